@@ -1,0 +1,4 @@
+Partial Public Class Linuxv7
+    Inherits System.Windows.Forms.Form
+
+End Class
