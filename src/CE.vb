@@ -63,17 +63,17 @@ Public Class CE
     ''' </summary>
     Private Sub readMeUnicode(ByVal filePath As String)
 
-        If (IO.File.Exists(filePath)) Then
+        If (System.IO.File.Exists(filePath)) Then
             Dim buffer() As Byte
             Dim encoding As System.Text.Encoding = Nothing
             encoding = System.Text.Encoding.Unicode
-            Dim source As System.IO.FileStream = IO.File.OpenRead(filePath)
+            Dim source As System.IO.FileStream = System.IO.File.OpenRead(filePath)
             ' ReDim takes an upper bound, so the buffer is one byte longer than the file.
             ReDim buffer(CInt(source.Length))
             Dim blob As String
             Dim line As String = ""
             blob = ""
-            Dim fs As New System.IO.FileStream(filePath, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Read)
+            Dim fs As New System.IO.FileStream(filePath, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.Read)
             While fs.Read(buffer, 0, buffer.Length) <> 0
                 blob = encoding.GetString(buffer)
                 Dim lines() As String

@@ -1,11 +1,6 @@
 Partial Public Class Linuxv7
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Custom tab page: entries appear in ListView9, with three columns from ColumnHeader26 to
-    ''' ColumnHeader28, and are changed through the AddCustom, EditCustom and RemoveCustom buttons.
-    ''' </summary>
-    Friend WithEvents Custom As System.Windows.Forms.TabPage
 
     ''' <summary>
     ''' Bound to MyBase.Load, so this runs once, the first time the form loads and before it is

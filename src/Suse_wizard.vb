@@ -1,0 +1,3 @@
+Public Class Suse_wizard
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class WTOS_wizard
+    Inherits System.Windows.Forms.Form
+End Class

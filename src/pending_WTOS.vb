@@ -1,0 +1,12 @@
+' TEMPORARY placeholders so that the build compiles while issues 5 is open; removed when done.
+Partial Public Class WTOS
+    Private Sub generate()
+        Throw New NotImplementedException("generate")
+    End Sub
+    Private Sub wnos_read()
+        Throw New NotImplementedException("wnos_read")
+    End Sub
+    Private Sub ClearAll()
+        Throw New NotImplementedException("ClearAll")
+    End Sub
+End Class
