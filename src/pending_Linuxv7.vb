@@ -1,4 +1,4 @@
-' TEMPORARY placeholders so that the build compiles while issues 13 and 14 are open.
+' TEMPORARY placeholders so that the build compiles while issue 14 is open.
 Partial Public Class Linuxv7
     Private Sub generate()
         Throw New NotImplementedException("generate")
@@ -6,7 +6,4 @@ Partial Public Class Linuxv7
     Private Sub Clear_all()
         Throw New NotImplementedException("Clear_all")
     End Sub
-End Class
-Public Class Linuxv7_Custom
-    Inherits System.Windows.Forms.Form
 End Class

@@ -1,4 +1,4 @@
-' TEMPORARY placeholders so that the build compiles while issues 5 is open; removed when done.
+' TEMPORARY placeholders so that the build compiles while issue 5 is open.
 Partial Public Class WTOS
     Private Sub generate()
         Throw New NotImplementedException("generate")
