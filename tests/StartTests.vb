@@ -1,0 +1,95 @@
+Imports Microsoft.Win32
+
+''' <summary>The start: registry key and language, the selection window, the update check.</summary>
+Public Class StartTests
+    Private Const KeyPath As String = "Software\BelteNex\ConfGen"
+
+    Private Shared Sub SetKey(ByVal language As String, ByVal noAutoUpdate As String)
+        Registry.CurrentUser.DeleteSubKeyTree(KeyPath, False)
+        If language Is Nothing Then Return
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(KeyPath)
+            key.SetValue("Language", language)
+            key.SetValue("NoAutoUpdate", noAutoUpdate)
+            key.SetValue("DefaultPath", System.IO.Path.GetTempPath())
+        End Using
+    End Sub
+
+    Private Shared Function Stored(ByVal name As String) As Object
+        Using key As RegistryKey = Registry.CurrentUser.OpenSubKey(KeyPath)
+            Return key.GetValue(name)
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub FirstStartCreatesTheKeyWithEnglish()
+        SetKey(Nothing, Nothing)
+        Using start As New Auswahl()
+            Assert.Equal("en-US", Stored("Language"))
+            Assert.Equal("en-US", guilanguage)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ChosenLanguageComesBackAtTheNextStart()
+        SetKey("en-US", "1")
+        Using start As New Auswahl()
+            start.ComboBox1.Text = "Deutsch"
+        End Using
+        Assert.Equal("de", Stored("Language"))
+        Using start As New Auswahl()
+            Assert.Equal("de", guilanguage)
+            Assert.Equal("Deutsch", start.ComboBox1.Text)
+        End Using
+        SetKey("en-US", "1")
+    End Sub
+
+    <Fact>
+    Public Sub OkOpensTheChosenEditorAndKeepsTheOptions()
+        SetKey("en-US", "1")
+        showsplash = False
+        Dim start As Auswahl = My.Forms.Auswahl
+        start.Show()
+        start.RadioButton3.Checked = True
+        start.dis_auto_up.Checked = False
+        start.OK_Button.PerformClick()
+        Application.DoEvents()
+        Assert.True(My.Forms.DirCom.Visible)
+        Assert.False(start.Visible)
+        Assert.Equal("0", Stored("NoAutoUpdate"))
+        My.Forms.DirCom.Close()
+    End Sub
+
+    ''' <summary>The update check at start shows Update for a newer version, with its changes.</summary>
+    <Fact>
+    Public Sub UpdateCheckAtStartShowsANewerVersion()
+        SetKey("en-US", "0")
+        VersionServer.Serve("9|9|9|Fix A|OK")
+        Dim message As String = WaitForUpdate(New Auswahl())
+        Assert.Contains("9.9.9", message)
+        Assert.Contains("Fix A", message)
+    End Sub
+
+    <Fact>
+    Public Sub UpdateCheckAtStartStaysSilentForAnOlderVersion()
+        SetKey("en-US", "0")
+        VersionServer.Serve("0|1|0|Old|OK")
+        Assert.Null(WaitForUpdate(New Auswahl()))
+    End Sub
+
+    ''' <summary>Waits for the Update dialog that the background check opens, and closes it.</summary>
+    Private Shared Function WaitForUpdate(ByVal start As Auswahl) As String
+        Dim waited As Stopwatch = Stopwatch.StartNew()
+        While start.BackgroundWorker1.IsBusy And waited.ElapsedMilliseconds < 10000
+            For Each f As Form In Application.OpenForms
+                If TypeOf f Is Update Then
+                    Dim message As String = CType(f, Update).RichTextBox1.Text
+                    f.Invoke(New Action(AddressOf f.Close))
+                    Return message
+                End If
+            Next
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        End While
+        Return Nothing
+    End Function
+End Class
