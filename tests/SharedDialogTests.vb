@@ -1,0 +1,58 @@
+Imports Microsoft.Win32
+
+''' <summary>The shared dialogs, opened from the editors' menus, and the Settings job.</summary>
+Public Class SharedDialogTests
+
+    Private Shared Function TextOf(ByVal dialog As Wizard_Tips) As String
+        Dim shown As String = dialog.RichTextBox1.Text
+        dialog.Schliessen.PerformClick()
+        Return shown
+    End Function
+
+    <Fact>
+    Public Sub HelpMenusOpenTheirDialogs()
+        guilanguage = "en-US"
+        Dim shown As New List(Of String)
+        Using ce As New CE()
+            Modal.Expect(Of Über)(Sub(f) shown.Add(TextOf(f)))
+            ce.AboutToolStripMenuItem1.PerformClick()
+            Modal.Expect(Of Feedback)(Sub(f) shown.Add(TextOf(f)))
+            ce.FeedbackToolStripMenuItem.PerformClick()
+            Modal.Expect(Of CE_Tips)(Sub(f) shown.Add(TextOf(f)))
+            ce.HowToCreateACEConfigAddonToolStripMenuItem.PerformClick()
+        End Using
+        Assert.Contains("Version " & My.Application.Info.Version.ToString, shown(0))
+        Assert.Contains("support@vendor.example", shown(1))
+        Assert.Contains("params.ini", shown(2))
+
+        Dim wtos As WTOS = My.Forms.WTOS
+        Modal.Expect(Of DDClite_Help)(Sub(f) shown.Add(TextOf(f)))
+        wtos.HowToConfigureDDCLiteToolStripMenuItem.PerformClick()
+        Assert.Contains("MAC address", shown(3))
+        wtos.GeneralTipsToolStripMenuItem.PerformClick()
+        wtos.FeedbackToolStripMenuItem.PerformClick()
+        Assert.True(My.Forms.General_Tips.Visible)
+        Assert.True(My.Forms.Feedback.Visible)
+        My.Forms.General_Tips.Close()
+        My.Forms.Feedback.Close()
+        wtos.Close()
+    End Sub
+
+    ''' <summary>Settings stores the default folder and creates it, all folders of the path.</summary>
+    <Fact>
+    Public Sub SettingsStoresAndCreatesTheDefaultFolder()
+        Dim folder As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "cg-settings", Guid.NewGuid().ToString("N"), "configs")
+        Registry.CurrentUser.CreateSubKey("Software\BelteNex\ConfGen").Close()
+        Dim wtos As WTOS = My.Forms.WTOS
+        Modal.Expect(Of Settings)(Sub(f)
+                                      f.TextBox1.Text = folder
+                                      f.Button1.PerformClick()
+                                  End Sub)
+        wtos.SettingsToolStripMenuItem.PerformClick()
+        wtos.Close()
+        Assert.True(System.IO.Directory.Exists(folder))
+        Using key As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\BelteNex\ConfGen")
+            Assert.Equal(folder, key.GetValue("DefaultPath"))
+        End Using
+    End Sub
+End Class
