@@ -728,10 +728,10 @@ Partial Public Class Linux
             ' row.
             If Cancled = False Then
 
-                ' The old row is removed and item1 is appended, so an edited entry moves to the
-                ' end of the list rather than staying in place.
+                ' The old row is removed and item1 takes its place, so row i and entry i of
+                ' globallicaArray stay the same session.
                 ListView1.Items.RemoveAt(linux_ica_idx)
-                ListView1.Items.AddRange(New ListViewItem() {item1})
+                ListView1.Items.Insert(linux_ica_idx, item1)
             End If
 
 
@@ -883,7 +883,7 @@ Partial Public Class Linux
             Dim index As Integer
             index = ListView4.FocusedItem.Index
             ListView4.Items.RemoveAt(index)
-            globallrdpArray.RemoveAt(index)
+            globalltecArray.RemoveAt(index)
             linux_tec_index -= 1
 
         End If
@@ -917,7 +917,7 @@ Partial Public Class Linux
             Dim index As Integer
             index = ListView5.FocusedItem.Index
             ListView5.Items.RemoveAt(index)
-            globallrdpArray.RemoveAt(index)
+            globallsshArray.RemoveAt(index)
             linux_ssh_index -= 1
 
         End If
