@@ -3,7 +3,7 @@ Imports System.Reflection
 ''' <summary>
 ''' Answers the modal dialogs that a job opens. A test names the dialog it expects and how to
 ''' answer it before it starts the job; a timer on the UI thread answers each one as it shows,
-''' in order. What the program's message boxes said is kept in Messages.
+''' by the first expectation that fits it. What the message boxes said is kept in Messages.
 ''' </summary>
 Friend Module Modal
     Private ReadOnly pending As New List(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
@@ -38,12 +38,14 @@ Friend Module Modal
             Return
         End If
         For Each f As Form In Application.OpenForms
-            If f.Visible AndAlso pending(0).Key(f) Then
-                Dim reply As Action(Of Form) = pending(0).Value
-                pending.RemoveAt(0)
-                reply(f)
-                Return
-            End If
+            For k As Integer = 0 To pending.Count - 1
+                If f.Visible AndAlso pending(k).Key(f) Then
+                    Dim reply As Action(Of Form) = pending(k).Value
+                    pending.RemoveAt(k)
+                    reply(f)
+                    Return
+                End If
+            Next
         Next
     End Sub
 End Module
