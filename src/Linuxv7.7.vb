@@ -254,11 +254,10 @@ Partial Public Class Linuxv7
             End If
 
             If Cancled = False Then
-                ' The old row is removed and the new item1 appended, so an edited entry moves to
-                ' the end of the list view.
+                ' The old row is replaced by item1 at the same place, so row and array entry stay
+                ' in step.
                 Me.ListView7.Items.RemoveAt(linux_vnc_idx)
-                ' the items have to be added as array to the listview so easy. Don´t ask why. I´ve cracked my head to figure that out
-                ListView7.Items.AddRange(New ListViewItem() {item1})
+                ListView7.Items.Insert(linux_vnc_idx, item1)
             End If
             VNCForm = Nothing
             Cancled = False
@@ -313,10 +312,9 @@ Partial Public Class Linuxv7
             End If
 
             If Cancled = False Then
-                ' As with VNC, the edited entry is appended and so moves to the end of the list.
+                ' As with VNC, the edited entry stays at its place.
                 Me.ListView6.Items.RemoveAt(linux_xdmcp_idx)
-                ' the items have to be added as array to the listview so easy. Don´t ask why. I´ve cracked my head to figure that out
-                ListView6.Items.AddRange(New ListViewItem() {item1})
+                ListView6.Items.Insert(linux_xdmcp_idx, item1)
             End If
             XDMCPForm = Nothing
             Cancled = False
@@ -372,8 +370,7 @@ Partial Public Class Linuxv7
 
             If Cancled = False Then
                 Me.ListView8.Items.RemoveAt(linux_vdm_idx)
-                ' the items have to be added as array to the listview so easy. Don´t ask why. I´ve cracked my head to figure that out
-                ListView8.Items.AddRange(New ListViewItem() {item1})
+                ListView8.Items.Insert(linux_vdm_idx, item1)
             End If
             VDMForm = Nothing
             Cancled = False
@@ -411,8 +408,7 @@ Partial Public Class Linuxv7
 
             If Cancled = False Then
                 Me.ListView9.Items.RemoveAt(linux_custom_idx)
-                ' the items have to be added as array to the listview so easy. Don´t ask why. I´ve cracked my head to figure that out
-                ListView9.Items.AddRange(New ListViewItem() {item1})
+                ListView9.Items.Insert(linux_custom_idx, item1)
             End If
             CustomForm = Nothing
             Cancled = False
@@ -663,7 +659,7 @@ Partial Public Class Linuxv7
 
     Private Sub ComboBox78_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ComboBox78.SelectedIndexChanged
         hotkeyenable = True
-        hotkey7 = ComboBox79.Text
+        hotkey7 = ComboBox78.Text
     End Sub
 
     Private Sub ComboBox77_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ComboBox77.SelectedIndexChanged
