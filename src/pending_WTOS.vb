@@ -1,8 +1,5 @@
 ' TEMPORARY placeholders so that the build compiles while issue 5 is open.
 Partial Public Class WTOS
-    Private Sub generate()
-        Throw New NotImplementedException("generate")
-    End Sub
     Private Sub wnos_read()
         Throw New NotImplementedException("wnos_read")
     End Sub
