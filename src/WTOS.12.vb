@@ -80,7 +80,7 @@ Partial Public Class WTOS
         If voll Then abschnitt &= wk("Exit", ExitIni)
         If GUI_locale <> "" Then abschnitt &= "Locale=" & qt(GUI_locale) & wo("LoadFont", ja(CheckBox147)) & vbCrLf
         abschnitt &= wk("LocaleList", localelist)
-        If volume & mute & micvol <> "" Or CheckBox142.Checked Or CheckBox145.Checked Then
+        If num(volume) & mute & num(micvol) <> "" Or CheckBox142.Checked Or CheckBox145.Checked Then
             abschnitt &= "Device=audio" & wo("Volume", num(volume)) & wo("Mute", idx(ComboBox8, mute)) & wo("Mic_Vol", num(micvol)) _
                 & wo("Mic_Mute", IIf(CheckBox142.Checked, "1", "")) & wo("Min_Cache", IIf(CheckBox145.Checked, "1", "")) & vbCrLf
         End If

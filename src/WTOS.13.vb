@@ -45,7 +45,9 @@ Partial Public Class WTOS
             c = Nothing
         End If
         If GlobalVar.newconfig = True Then
-            ' Emptying a control raises its handler, which empties the field it fills.
+            ' Emptying a control raises its handler, which empties the field it fills. Some
+            ' handlers fill a box emptied before them (CheckBox33 the privilege): a second pass.
+            leeren(TabControl1)
             leeren(TabControl1)
             ListView1.Items.Clear()
             ListView2.Items.Clear()
@@ -672,17 +674,17 @@ Partial Public Class WTOS
             GlobalVar.wtos_ica_index += 1
             liv = New ListViewItem(GlobalVar.wtos_ica_index & ".")
             liv.Checked = True
-            liv.SubItems.Add(eintrag.description)
-            liv.SubItems.Add(eintrag.host)
-            liv.SubItems.Add(eintrag.application)
+            liv.SubItems.Add(CStr(eintrag.description))
+            liv.SubItems.Add(CStr(eintrag.host))
+            liv.SubItems.Add(CStr(eintrag.application))
             GlobalVar.globalicaArray.Add(eintrag)
             ListView2.Items.Add(liv)
         Else
             GlobalVar.wtos_rdp_index += 1
             liv = New ListViewItem(GlobalVar.wtos_rdp_index & ".")
             liv.Checked = True
-            liv.SubItems.Add(eintrag.description)
-            liv.SubItems.Add(eintrag.host)
+            liv.SubItems.Add(CStr(eintrag.description))
+            liv.SubItems.Add(CStr(eintrag.host))
             GlobalVar.globalrdpArray.Add(eintrag)
             ListView1.Items.Add(liv)
         End If
