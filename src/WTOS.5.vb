@@ -268,14 +268,14 @@ Partial Public Class WTOS
             If addusr Is Nothing Then
                 addusr = Registry.LocalMachine.CreateSubKey("Software\\BelteNex\\ConfGen")
             End If
-            ' Registry value names are not case-sensitive, so "DBUSer" written here is the same
-            ' value that the other handlers read back as "DBUser".
-            addusr.SetValue("DBUSer", DBUser)
+            ' Written as "DBUser", the name that the other handlers read back (Mono's registry
+            ' tells names apart by case).
+            addusr.SetValue("DBUser", DBUser)
             addusr.SetValue("DBPassword", DBPassword)
 
             ' The values are read back so that DBUser and DBPassword hold exactly what the other
             ' handlers will later find in the registry.
-            DBUser = addusr.GetValue("DBUSer", "DEFAULT-VALUE").ToString()
+            DBUser = addusr.GetValue("DBUser", "DEFAULT-VALUE").ToString()
             DBPassword = addusr.GetValue("DBPassword", "DEFAULT-VALUE").ToString()
 
             addusr.Close()
