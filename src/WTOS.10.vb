@@ -321,7 +321,7 @@ Partial Public Class WTOS
     ''' <summary>
     ''' #Display Settings-Gray-Color Button1  
     ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
             Dim currentcolor As Color = ColorDialog1.Color
@@ -346,7 +346,7 @@ Partial Public Class WTOS
     ''' <summary>
     ''' #Display Settings-Gray-Color Button4  
     ''' </summary>
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
             Dim currentcolor As Color = ColorDialog1.Color
@@ -371,7 +371,7 @@ Partial Public Class WTOS
     ''' <summary>
     ''' #Display Settings-Gray-Color Button6  
     ''' </summary>
-    Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
             Dim currentcolor As Color = ColorDialog1.Color
