@@ -315,12 +315,13 @@ Public Class CE
             myProcess.WaitForExit()
             If My.Computer.FileSystem.FileExists(AppPath & "\config.tmp") Then
                 ' AllDialogs shows the shell copy and overwrite dialogs. With DoNothing, a cancel
-                ' does not throw, and the temp file is still deleted afterwards.
-                My.Computer.FileSystem.CopyFile(AppPath & "\config.tmp", filepath & "\config.bin", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                ' does not throw, and the temp file is still deleted afterwards. FileIO.FileSystem is
+                ' what My.Computer.FileSystem forwards to (Mono's forwards these two to CopyDirectory).
+                Microsoft.VisualBasic.FileIO.FileSystem.CopyFile(AppPath & "\config.tmp", filepath & "\config.bin", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                 My.Computer.FileSystem.DeleteFile(AppPath & "\config.tmp")
             End If
             If My.Computer.FileSystem.FileExists(AppPath & "\params.tmp") Then
-                My.Computer.FileSystem.CopyFile(AppPath & "\params.tmp", filepath & "\params.ini", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                Microsoft.VisualBasic.FileIO.FileSystem.CopyFile(AppPath & "\params.tmp", filepath & "\params.ini", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                 My.Computer.FileSystem.DeleteFile(AppPath & "\params.tmp")
             End If
 
