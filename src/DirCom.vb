@@ -92,7 +92,7 @@ Public Class DirCom
         ' end 25 reach six hosts.
         pattern = "(?<ip>\d{1,3}.\d{1,3}.\d{1,3}).(?<lastokt>\d{1,3})"
         ' Wake-on-LAN works from the MAC box, so address parsing is skipped for it.
-        If Btn_WTOS_WOL.Checked = False Then
+        If Btn_WTOS_WOL.Checked = False And Btn_LX_WOL.Checked = False Then
             Dim matchstart As Match = Regex.Match(startipstr, pattern)
             Dim matchend As Match = Regex.Match(endipstr, pattern)
             If matchstart.Success Then

@@ -12,6 +12,11 @@ Public Class CETests
     ''' <summary>The form with the stand-ins beside the program and a UTF-16 export loaded.</summary>
     Private Shared Function Editor() As CE
         GlobalVar.guilanguage = "en-US"
+        ' Opening the form closes the selection window, whose making reads these.
+        Using k As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\BelteNex\ConfGen")
+            k.SetValue("Language", "en-US")
+            k.SetValue("NoAutoUpdate", "1")
+        End Using
         ' Generate appends to params.tmp and deletes it only after a finished run.
         System.IO.File.Delete(Path.Combine(Application.StartupPath, "params.tmp"))
         For Each tool As String In Tools
