@@ -178,6 +178,7 @@ Public Class LinuxFormTests
     <Fact>
     Public Sub CheckForUpdatesTellsWhenTheSiteCannotBeReached()
         Dim f As Linux = Editor()
+        VersionServer.Serve("Not Found")
         Modal.Messages.Clear()
         Modal.ExpectMessage()
         f.CheckForUpdatesToolStripMenuItem.PerformClick()

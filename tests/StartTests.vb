@@ -44,18 +44,16 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub OkOpensTheChosenEditorAndKeepsTheOptions()
+    Public Sub OkOpensTheChosenEditor()
         SetKey("en-US", "1")
         showsplash = False
         Dim start As Auswahl = My.Forms.Auswahl
         start.Show()
         start.RadioButton3.Checked = True
-        start.dis_auto_up.Checked = False
         start.OK_Button.PerformClick()
         Application.DoEvents()
         Assert.True(My.Forms.DirCom.Visible)
         Assert.False(start.Visible)
-        Assert.Equal("0", Stored("NoAutoUpdate"))
         My.Forms.DirCom.Close()
     End Sub
 

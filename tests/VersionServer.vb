@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Stands in for the vendor's web site in the update checks: answers every request with the
 ''' version text last given to Serve. The program's requests reach it through http_proxy, with
-''' their URLs unchanged; one server serves the whole run, as the proxy is read once.
+''' their URLs unchanged; one server serves the whole run.
 ''' </summary>
 Friend Module VersionServer
     Private answer As String
@@ -12,7 +12,9 @@ Friend Module VersionServer
         If listener IsNot Nothing Then Return
         listener = New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         listener.Start()
-        Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & CType(listener.LocalEndpoint, Net.IPEndPoint).Port)
+        Dim proxy As String = "http://127.0.0.1:" & CType(listener.LocalEndpoint, Net.IPEndPoint).Port
+        Environment.SetEnvironmentVariable("http_proxy", proxy)
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy(proxy)
         Dim server As New Threading.Thread(Sub()
                                                While True
                                                    Using client As Net.Sockets.TcpClient = listener.AcceptTcpClient()
