@@ -48,16 +48,16 @@ Partial Public Class Viance
         ausgabepfad = filepath & "\wlx.ini"
 
         ' The working file goes to TEMP, then TMP, then the root of drive C when both variables
-        ' are empty. In that last case the path is "c:\wlxtemp.ini".
-        ausgabe = My.Application.GetEnvironmentVariable("TEMP")
-        If ausgabe = "" Then : ausgabe = My.Application.GetEnvironmentVariable("TMP") : End If
+        ' are empty or unset. In that last case the path is "c:\wlxtemp.ini".
+        ausgabe = Environ("TEMP")
+        If ausgabe = "" Then : ausgabe = Environ("TMP") : End If
         If ausgabe = "" Then : ausgabe = "c:" : End If
         ausgabe = ausgabe & "\wlxtemp.ini"
 
         ' Built with the same fallback as the working file. In this method this file is only
         ' deleted, never written.
-        eingabe = My.Application.GetEnvironmentVariable("TEMP")
-        If eingabe = "" Then : eingabe = My.Application.GetEnvironmentVariable("TMP") : End If
+        eingabe = Environ("TEMP")
+        If eingabe = "" Then : eingabe = Environ("TMP") : End If
         If eingabe = "" Then : eingabe = "c:" : End If
         eingabe = eingabe & "\wnosini.tmp"
 
@@ -75,7 +75,9 @@ Partial Public Class Viance
         ' OpenMode.Append creates the file if it does not exist yet. OpenShare.LockWrite keeps
         ' other processes from writing to it while it is open. Every block below opens and closes
         ' the file on its own, so the order of the blocks is the order of the lines in the file.
-        FileOpen(filenumber, ausgabe, OpenMode.Append, OpenAccess.Write, OpenShare.LockWrite)
+        ' This first open uses OpenMode.Output, which starts the file empty even where the check
+        ' above does not see a leftover file (a "c:\" path under Mono).
+        FileOpen(filenumber, ausgabe, OpenMode.Output, OpenAccess.Write, OpenShare.LockWrite)
         ' The header lines start with ";" so the reader of the file ignores them. The version line
         ' is filled in from the value built above.
         Print(filenumber, "") : PrintLine(1)
@@ -913,7 +915,7 @@ Partial Public Class Viance
         ' With UICancelOption.DoNothing a cancel in those dialogs raises no exception, so the
         ' delete and the message below still run.
         If displayconf = False Then
-            My.Computer.FileSystem.CopyFile(ausgabe, ausgabepfad, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            Microsoft.VisualBasic.FileIO.FileSystem.CopyFile(ausgabe, ausgabepfad, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
             My.Computer.FileSystem.DeleteFile(ausgabe)
 
             ' The message is shown only for the GUI languages "en-US" and "de"; any other value

@@ -100,6 +100,8 @@ Partial Public Class Viance
         FolderBrowserDialog1.SelectedPath = GlobalVar.settings_path
         If (FolderBrowserDialog1.ShowDialog = DialogResult.OK) Then
             filepath = FolderBrowserDialog1.SelectedPath
+            ' generate extends timezone in place, so it is reloaded before every call.
+            timezone = ComboBox14.Text
             generate()
         End If
     End Sub
@@ -144,6 +146,11 @@ Partial Public Class Viance
             CheckBox91.Checked = False
 
             '******************************clear combobox
+            ' Text = "" keeps the selected item, and choosing or reading that item again would then
+            ' raise no SelectedIndexChanged: the selection is dropped first.
+            For Each clearbox As ComboBox In New ComboBox() {ComboBox2, ComboBox4, ComboBox10, ComboBox12, ComboBox13, ComboBox14, ComboBox15, ComboBox16, ComboBox17, ComboBox18, ComboBox24, ComboBox25, ComboBox26, ComboBox27, ComboBox28, ComboBox30, ComboBox31, ComboBox34, ComboBox35, ComboBox36, ComboBox37, ComboBox38, ComboBox39, ComboBox40, ComboBox41, ComboBox42, ComboBox43, ComboBox44, ComboBox45, ComboBox48, ComboBox49, ComboBox50, ComboBox51, ComboBox52, ComboBox53, ComboBox54, ComboBox55, ComboBox153, ComboBox154, ComboBox155}
+                clearbox.SelectedIndex = -1
+            Next
             ComboBox2.Text = ""
             ComboBox4.Text = ""
             ' These boxes are hidden as well as emptied, so a cleared form starts with them out of

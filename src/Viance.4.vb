@@ -58,7 +58,7 @@ Partial Public Class Viance
                     ' Everything is lowercased and every double quote is removed before matching.
                     ' This is why all keys and cases below are compared in lower case, and why
                     ' every loaded value, passwords included, reaches the form in lower case.
-                    orginaltext = line.ToLower.Replace(Chr(34), Nothing)
+                    orginaltext = line.ToLower.Replace(Chr(34), "")
 
                     ' A value cannot contain "=", because each "=" starts a new segment. For
                     ' example, "keyboard=de mousespeed=1" becomes "keyboard", "de mousespeed" and
@@ -211,8 +211,6 @@ Partial Public Class Viance
                             ' earlier lines until another printer key changes it.
                             If temparray(0) = "printer" Then
                                 If printertyp = "local" Then
-                                    ComboBox30.Text = tempstring
-                                    ComboBox30.Refresh()
                                     If keytext1 = "name" Then
                                         TextBox32.Text = tempstring
                                     End If
@@ -308,7 +306,7 @@ Partial Public Class Viance
                                     Case "u"
                                         ComboBox153.Text = "USB"
                                     Case "p"
-                                        ComboBox153.Text = "PXE-LAN"
+                                        ComboBox153.Text = "PXE - LAN"
                                     Case "n"
                                         ComboBox153.Text = "None"
                                 End Select
@@ -318,7 +316,7 @@ Partial Public Class Viance
                                     Case "u"
                                         ComboBox154.Text = "USB"
                                     Case "p"
-                                        ComboBox154.Text = "PXE-LAN"
+                                        ComboBox154.Text = "PXE - LAN"
                                     Case "n"
                                         ComboBox154.Text = "None"
                                 End Select
@@ -328,7 +326,7 @@ Partial Public Class Viance
                                     Case "u"
                                         ComboBox155.Text = "USB"
                                     Case "p"
-                                        ComboBox155.Text = "PXE-LAN"
+                                        ComboBox155.Text = "PXE - LAN"
                                     Case "n"
                                         ComboBox155.Text = "None"
                                 End Select
@@ -390,9 +388,7 @@ Partial Public Class Viance
                                         ComboBox28.Text = "Portuguese"
                                     Case "ro"
                                         ComboBox28.Text = "Romanian"
-                                    ' Matches only with the space after the comma. Only the ends
-                                    ' of a value are trimmed, so "ru,us" does not match.
-                                    Case "ru, us"
+                                    Case "ru,us"
                                         ComboBox28.Text = "Russian"
                                     Case "sk_qwerty"
                                         ComboBox28.Text = "Slovakian"
@@ -528,6 +524,10 @@ Partial Public Class Viance
                                 ' Only "yes" changes this box, and only to checked. Any other
                                 ' value leaves it as it was.
                                 If tempstring = "yes" Then CheckBox12.Checked = True
+                            End If
+                            If keytext1 = "maxvncd" Then
+                                NumericUpDown2.Text = tempstring
+                                NumericUpDown2.Refresh()
                             End If
                             If keytext1 = "micvolume" Then
                                 NumericUpDown4.Text = tempstring
@@ -678,8 +678,6 @@ Partial Public Class Viance
                             ' as the middle pairs.
                             If temparray(0) = "printer" Then
                                 If printertyp = "local" Then
-                                    ComboBox30.Text = tempstring
-                                    ComboBox30.Refresh()
                                     If keytext1 = "name" Then
                                         TextBox32.Text = tempstring
                                     End If
