@@ -64,8 +64,12 @@ Partial Public Class Viance
         repeatrate = ComboBox44.Text
     End Sub
 
-    Private Sub NumericUpDown3_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown3.ValueChanged
-        CursorHideDelay = NumericUpDown3.Value
+    ''' <summary>
+    ''' The numeric boxes hand on their text: a typed number and the Text that viance_read sets
+    ''' reach Value only when the box is validated, while Text also follows the arrows.
+    ''' </summary>
+    Private Sub NumericUpDown3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown3.TextChanged
+        CursorHideDelay = NumericUpDown3.Text
     End Sub
 
     Private Sub ComboBox34_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox34.SelectedIndexChanged
@@ -151,12 +155,12 @@ Partial Public Class Viance
         flow = ComboBox39.Text
     End Sub
 
-    Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged
-        audiovolume = NumericUpDown1.Value
+    Private Sub NumericUpDown1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.TextChanged
+        audiovolume = NumericUpDown1.Text
     End Sub
 
-    Private Sub NumericUpDown4_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown4.ValueChanged
-        micvol = NumericUpDown4.Value
+    Private Sub NumericUpDown4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown4.TextChanged
+        micvol = NumericUpDown4.Text
     End Sub
 
     Private Sub TextBox33_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox33.TextChanged
@@ -248,8 +252,8 @@ Partial Public Class Viance
         changeroot = TextBox26.Text
     End Sub
 
-    Private Sub NumericUpDown2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown2.ValueChanged
-        maxvncd = NumericUpDown2.Value
+    Private Sub NumericUpDown2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown2.TextChanged
+        maxvncd = NumericUpDown2.Text
     End Sub
 
     Private Sub TextBox36_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox36.TextChanged

@@ -172,7 +172,7 @@ Public Class VianceTests
         Assert.Equal("Russian", f.ComboBox28.Text)
         Assert.Equal("Cordoba", f.ComboBox48.Text)
         Assert.Equal("LPT1", f.ComboBox30.Text)
-        Assert.Equal(3D, f.NumericUpDown2.Value)
+        Assert.Equal("3", f.NumericUpDown2.Text)
         Dim shown As String = Nothing
         Modal.Expect(Of Display_opened_file)(Sub(d)
                                                  shown = d.RichTextBox1.Text
