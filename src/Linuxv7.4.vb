@@ -24,7 +24,7 @@ Partial Public Class Linuxv7
             ComboBox33.Text = GlobalVar.wizard_privilege
             privilege = GlobalVar.wizard_privilege
             ComboBox28.Text = GlobalVar.wizard_keyboard
-            Language = GlobalVar.wizard_keyboard
+            keyboard = GlobalVar.wizard_keyboard
             ComboBox24.Text = GlobalVar.wizard_resolution
             resolution = GlobalVar.wizard_resolution
             TextBox24.Text = GlobalVar.wizard_timeserver
@@ -91,7 +91,7 @@ Partial Public Class Linuxv7
             End If
             If GlobalVar.wizard_suse_timezoneregion15 <> "" Then
                 TimeZoneRegion = GlobalVar.wizard_suse_timezoneregion15
-                ComboBox53.Text = GlobalVar.wizard_suse_timezoneregion15
+                ComboBox54.Text = GlobalVar.wizard_suse_timezoneregion15
             End If
             If GlobalVar.wizard_suse_timezoneregion16 <> "" Then
                 TimeZoneRegion = GlobalVar.wizard_suse_timezoneregion16

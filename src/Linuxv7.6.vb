@@ -423,7 +423,6 @@ Partial Public Class Linuxv7
                                             ComboBox30.Text = value.ToUpper
                                             printertyp = "local"
                                         ElseIf value = "lpd" Then
-                                            ComboBox29.Text = value.ToUpper
                                             printertyp = "netz"
                                         ElseIf value = "smbprinter" Then
                                             ComboBox29.Text = value.ToUpper
@@ -442,8 +441,6 @@ Partial Public Class Linuxv7
                                     ' line.
                                     If line(0) = "printer" Then
                                         If printertyp = "local" Then
-                                            ComboBox30.Text = value
-                                            ComboBox30.Refresh()
                                             If key = "name" Then
                                                 TextBox32.Text = value
                                             End If
@@ -771,7 +768,7 @@ Partial Public Class Linuxv7
                                                 ComboBox28.Text = "Gerogia Russian"
                                             Case "de"
                                                 ComboBox28.Text = "German"
-                                            Case "de_CH"
+                                            Case "de_ch"
                                                 ComboBox28.Text = "German Swiss German"
                                             Case "de_deadacute"
                                                 ComboBox28.Text = "German Dead acute"
@@ -995,7 +992,7 @@ Partial Public Class Linuxv7
                                                 ComboBox28.Text = "Swiss French, eliminate dead keys"
                                             Case "ch_fr_sundeadkeys"
                                                 ComboBox28.Text = "Swiss French, Sun dead keys"
-                                            Case "de_CH"
+                                            Case "de_ch"
                                                 ComboBox28.Text = "Swiss German"
                                             Case "ch_de_nodeadkeys"
                                                 ComboBox28.Text = "Swiss German, eliminate dead keys"
@@ -1074,7 +1071,7 @@ Partial Public Class Linuxv7
                                                 ComboBox29.Text = "Italian"
                                             Case "nl_nl.utf-8"
                                                 ComboBox29.Text = "Dutch"
-                                            Case "tr_Ttr.utf-8"
+                                            Case "tr_tr.utf-8"
                                                 ComboBox29.Text = "Turkish"
                                         End Select
                                         ComboBox29.Refresh()
@@ -1187,8 +1184,8 @@ Partial Public Class Linuxv7
                                         End If
                                     End If
                                     If key = "micvolume" Then
-                                        NumericUpDown3.Text = value
-                                        NumericUpDown3.Refresh()
+                                        NumericUpDown4.Text = value
+                                        NumericUpDown4.Refresh()
                                     End If
                                     If key = "micmute" Then
                                         If value = "yes" Then
@@ -1508,7 +1505,6 @@ Partial Public Class Linuxv7
                                             ComboBox30.Text = value.ToUpper
                                             printertyp = "local"
                                         ElseIf value = "lpd" Then
-                                            ComboBox29.Text = value.ToUpper
                                             printertyp = "netz"
                                         ElseIf value = "smbprinter" Then
                                             ComboBox29.Text = value.ToUpper
@@ -1524,8 +1520,6 @@ Partial Public Class Linuxv7
                                     ' it.
                                     If line(0) = "printer" Then
                                         If printertyp = "local" Then
-                                            ComboBox30.Text = value
-                                            ComboBox30.Refresh()
                                             If key = "name" Then
                                                 TextBox32.Text = value
                                             End If
@@ -2745,13 +2739,11 @@ Partial Public Class Linuxv7
                                                         vd.fullscreen = True
                                                     End If
                                                 End If
-                                                ' desktop and desktopsize are set by the key alone,
-                                                ' whatever the value.
                                                 If key = "desktop" Then
-                                                    vd.desktop = True
+                                                    vd.desktop = value
                                                 End If
                                                 If key = "desktopsize" Then
-                                                    vd.desktopsize = True
+                                                    vd.desktopsize = value
                                                 End If
                                                 If key = "interactive" Then
                                                     If value = "yes" Then
@@ -3020,7 +3012,7 @@ Partial Public Class Linuxv7
                                                 End If
                                                 If key = "localcopy" Then
                                                     If value = "yes" Then
-                                                        vo.localcopy = True
+                                                        cust.localcopy = True
                                                     End If
                                                 End If
 
@@ -3033,16 +3025,16 @@ Partial Public Class Linuxv7
                                                 line_in_file = "aa"
                                             End If
                                         Loop
-                                        Dim customitem As New ListViewItem(lvncsessioncounter & ".")
+                                        ' Custom rows are numbered from linux_custom_index, as the
+                                        ' Custom dialog numbers them, and appended to ListView9.
+                                        linux_custom_index = linux_custom_index + 1
+                                        Dim customitem As New ListViewItem(linux_custom_index & ".")
                                         customitem.Checked = True
-                                        customitem.SubItems.Add(vo.description)
-                                        customitem.SubItems.Add(vo.host)
+                                        customitem.SubItems.Add(cust.description)
+                                        customitem.SubItems.Add(cust.command)
                                         item1 = customitem
-                                        globalv7vncArray.Add(vo)
-                                        ListView7.Items.AddRange(New ListViewItem() {item1})
-
-                                        linux_vnc_index = lvncsessioncounter
-                                        lvncsessioncounter = lvncsessioncounter + 1
+                                        globalv7customArray.Add(cust)
+                                        ListView9.Items.AddRange(New ListViewItem() {item1})
                                     End If
 
                                 End If
