@@ -902,7 +902,8 @@ Partial Public Class Linuxv7
     End Sub
 
     ''' <summary>
-    ''' Writes a section's banner and its lines, when it has any.
+    ''' Writes a section's banner and its lines, when it has any. Every banner starts with an empty
+    ''' line, which the reader may take as the line after a session block.
     ''' </summary>
     Private Sub WriteSection(ByVal filenumber As Integer, ByVal title As String, ByVal sec As String)
         If sec <> "" Then
@@ -910,7 +911,7 @@ Partial Public Class Linuxv7
             Print(filenumber, ";*************************************************************") : PrintLine(filenumber)
             Print(filenumber, ";*" & title.PadLeft((59 + title.Length) \ 2).PadRight(59) & "*") : PrintLine(filenumber)
             Print(filenumber, ";*************************************************************") : PrintLine(filenumber)
-            Print(filenumber, sec) : PrintLine(filenumber)
+            Print(filenumber, sec.TrimEnd(vbCr, vbLf)) : PrintLine(filenumber)
         End If
     End Sub
 

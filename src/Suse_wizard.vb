@@ -24,6 +24,13 @@ Public Class Suse_wizard
     Public Sub New()
         System.Threading.Thread.CurrentThread.CurrentUICulture = New System.Globalization.CultureInfo(GlobalVar.guilanguage)
         InitializeComponent()
+    End Sub
+
+    ''' <summary>
+    ''' The lists are filled when the wizard is shown, not when it is made: the editor's Load
+    ''' closes the default instance, which makes one if there was none.
+    ''' </summary>
+    Private Sub Suse_wizard_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         FillFrom(privilege, GetType(Linuxv7), "ComboBox33")
         FillFrom(keyboard, GetType(Linuxv7), "ComboBox28")
         FillFrom(resolution, GetType(Linuxv7), "ComboBox24")
