@@ -26,9 +26,6 @@ Partial Public Class Linuxv7
         If ausgabe = "" Then : ausgabe = System.Environment.GetEnvironmentVariable("TMP") : End If
         If ausgabe = "" Then : ausgabe = "c:" : End If
         ausgabe = ausgabe & "\wlxtemp.ini"
-        If System.IO.File.Exists(ausgabe) Then
-            System.IO.File.Delete(ausgabe)
-        End If
 
         ' Each section is collected first, every line led by a line break; a section with no line
         ' gets no banner.
@@ -37,7 +34,8 @@ Partial Public Class Linuxv7
         Dim pairs As String
         Dim block As String
         Dim filenumber As Integer = FreeFile()
-        FileOpen(filenumber, ausgabe, OpenMode.Append, OpenAccess.Write, OpenShare.LockWrite)
+        ' Output starts the working file anew, also over one left by Display generated file.
+        FileOpen(filenumber, ausgabe, OpenMode.Output, OpenAccess.Write, OpenShare.LockWrite)
         Print(filenumber, "") : PrintLine(filenumber)
         Print(filenumber, ";*************************************************************") : PrintLine(filenumber)
         Print(filenumber, ";*                                                           *") : PrintLine(filenumber)

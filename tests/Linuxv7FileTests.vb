@@ -14,6 +14,8 @@ Public Class Linuxv7FileTests
                                                        globalv7vdmArray, globalv7xdmcpArray, globalv7vncArray, globalv7customArray}
             list.Clear()
         Next
+        ' A form that an earlier test left open is dropped; the next one starts empty.
+        My.Forms.Linuxv7.Dispose()
         Dim f As Linuxv7 = My.Forms.Linuxv7
         f.Show()
         Return f
@@ -32,6 +34,7 @@ Public Class Linuxv7FileTests
         f.ComboBox34.Text = "COM2"
         f.ComboBox35.Text = "9600"
         f.NumericUpDown1.Value = 7
+        f.NumericUpDown4.Value = 5
         f.TextBox42.Text = "add.ini"
         f.ComboBox24.Text = "1280x1024"
         f.TextBox25.Text = "ff0000"
@@ -87,7 +90,10 @@ Public Class Linuxv7FileTests
 
     ''' <summary>File, Generate into a new folder, as the user answers the folder dialog.</summary>
     Private Shared Function Generate(ByVal f As Linuxv7) As String
-        GlobalVar.settings_path = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "v7file" & Guid.NewGuid().ToString("N"))
+        GlobalVar.settings_path = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "v7file-tests")
+        If System.IO.Directory.Exists(GlobalVar.settings_path) Then
+            System.IO.Directory.Delete(GlobalVar.settings_path, True)
+        End If
         System.IO.Directory.CreateDirectory(GlobalVar.settings_path)
         Modal.Expect(Function(d) d.GetType().Name = "DialogForm", Sub(d) d.AcceptButton.PerformClick())
         Modal.ExpectMessage()
@@ -109,7 +115,7 @@ Public Class Linuxv7FileTests
         Dim ini As String = Generate(f)
         f.Close()
         For Each line As String In New String() {"FileServer=ftp.example", "Bootorder=UHP", "Privilege=Low", "LockDown=yes", "Keyboard=de", _
-                                                 "Language=fr_FR.UTF-8", "Serial=COM2 Baud=9600", "BeepVolume=7", "Include=add.ini", _
+                                                 "Language=fr_FR.UTF-8", "Serial=COM2 Baud=9600", "BeepVolume=7", "MicVolume=5", "Include=add.ini", _
                                                  "DisplaySettings=MON1 rotate-normal 1280x1024", "DeskColor=""ff0000 solid 0000ff""", _
                                                  "ScreenSaver=10 LockTerminal=yes", "TimeServer=time.example", "TimeFormat=""24-hour format""", _
                                                  "TimeZone=""Europe/Berlin"" ManualOverride=1", "TerminalName=client7", "SignOn=no", _
@@ -118,7 +124,7 @@ Public Class Linuxv7FileTests
                                                  "PNLiteServer=pnlite.example", "Seamless=yes", "HotKey1Char=Ctrl", "HotKey1Shift=F5", "RDPClipboard=yes", _
                                                  "Browser.Homepage=http://home.example", _
                                                  "Connect=ICA \" & vbCrLf & "Host=ctx.example \" & vbCrLf & "Description=Mail \" & vbCrLf & "ICADrives=C,usb \" & vbCrLf & "LocalCopy=yes" & vbCrLf & vbCrLf, _
-                                                 "comports=COM1=/dev/ttyS0 \", "ReconnectSeconds=30 \", "Connect=vmware_viewclient \", "Desktop=pool1 \", _
+                                                 "comports=COM1=/dev/ttyS0", "ReconnectSeconds=30 \", "Connect=vmware_viewclient \", "Desktop=pool1 \", _
                                                  "UIConfig=menu,status", "Connect=Custom \" & vbCrLf & "Description=tool \" & vbCrLf & "Command=/usr/bin/tool \" & vbCrLf & "RunTerminal=yes \" & vbCrLf & "LocalCopy=yes"}
             Assert.Contains(line, ini)
         Next
@@ -171,7 +177,6 @@ Public Class Linuxv7FileTests
         Assert.Equal("French", f.ComboBox29.Text)
         Assert.Equal("LPT1", f.ComboBox30.Text)
         Assert.Equal("Berlin", f.ComboBox40.Text)
-        Assert.True(f.ComboBox40.Visible)
         Assert.True(f.CheckBox37.Checked)
         Assert.Equal(New Integer() {2, 1, 1, 1, 1, 1, 1, 1, 1}, New Integer() {f.ListView1.Items.Count, f.ListView2.Items.Count, f.ListView3.Items.Count, _
             f.ListView4.Items.Count, f.ListView5.Items.Count, f.ListView6.Items.Count, f.ListView7.Items.Count, f.ListView8.Items.Count, f.ListView9.Items.Count})

@@ -14,7 +14,8 @@ Public Class SuseWizardTests
         For Each list As ArrayList In New ArrayList() {globalv7icaArray, globalv7rdpArray, globalv7fireArray, globalv7vdmArray}
             list.Clear()
         Next
-        System.IO.File.Delete("c:\wlx.ini")
+        ' Written with "/": under Mono, File.Exists and File.Delete do not find a "c:\" path.
+        System.IO.File.Delete("c:/wlx.ini")
         Dim a As Auswahl = My.Forms.Auswahl
         a.Show()
         a.RadioButton5.Checked = True
@@ -49,9 +50,9 @@ Public Class SuseWizardTests
         Assert.Equal("German", f.ComboBox28.Text)
         Assert.Equal("Berlin", f.ComboBox40.Text)
         Assert.Equal(New Integer() {1, 1, 1}, New Integer() {f.ListView2.Items.Count, f.ListView8.Items.Count, f.ListView3.Items.Count})
-        Dim ini As String = System.IO.File.ReadAllText("c:\wlx.ini")
+        Dim ini As String = System.IO.File.ReadAllText("c:/wlx.ini")
         f.Close()
-        System.IO.File.Delete("c:\wlx.ini")
+        System.IO.File.Delete("c:/wlx.ini")
         For Each line As String In New String() {"Keyboard=de", "TimeZone=""Europe/Berlin""", "DefaultUser=Guest", _
                                                  "Connect=RDP \" & vbCrLf & "Host=rds.example \", "Username=anna \", "Password=secret \", _
                                                  "Connect=vmware_viewclient \", "Port=443 \", "UseSSL=yes \", _
@@ -78,7 +79,7 @@ Public Class SuseWizardTests
         For Each o As Form In Application.OpenForms
             Assert.False(TypeOf o Is Linuxv7)
         Next
-        Assert.False(System.IO.File.Exists("c:\wlx.ini"))
+        Assert.False(System.IO.File.Exists("c:/wlx.ini"))
         My.Forms.Auswahl.Close()
     End Sub
 End Class
