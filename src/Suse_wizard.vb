@@ -54,7 +54,7 @@ Public Class Suse_wizard
         Loop
     End Sub
 
-    Private Sub timezone_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles timezone.SelectedIndexChanged
+    Private Sub timezone_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles timezone.TextChanged
         ' The regions of the chosen area, as the editor's region box of that area lists them.
         region.Text = ""
         region.Items.Clear()
@@ -64,7 +64,7 @@ Public Class Suse_wizard
         End If
     End Sub
 
-    Private Sub region_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles region.SelectedIndexChanged
+    Private Sub region_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles region.TextChanged
         city.Text = ""
         city.Items.Clear()
         Dim k As Integer = Array.IndexOf(cityregions, region.Text)
