@@ -10,9 +10,9 @@ Friend Module Modal
     Private WithEvents poll As Timer
     Public ReadOnly Messages As New List(Of String)
 
-    ''' <summary>Answers the next open form of type T with reply.</summary>
+    ''' <summary>Answers the next open form of type T (not of a type derived from it) with reply.</summary>
     Public Sub Expect(Of T As Form)(ByVal reply As Action(Of T))
-        Expect(Function(f) TypeOf f Is T, Sub(f) reply(CType(f, T)))
+        Expect(Function(f) f.GetType() Is GetType(T), Sub(f) reply(CType(f, T)))
     End Sub
 
     ''' <summary>Answers the next message box with OK (or Yes), keeping its text in Messages.</summary>

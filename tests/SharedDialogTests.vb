@@ -25,6 +25,7 @@ Public Class SharedDialogTests
         Assert.Contains("support@vendor.example", shown(1))
         Assert.Contains("params.ini", shown(2))
 
+        wizard_active = False
         Dim wtos As WTOS = My.Forms.WTOS
         Modal.Expect(Of DDClite_Help)(Sub(f) shown.Add(TextOf(f)))
         wtos.HowToConfigureDDCLiteToolStripMenuItem.PerformClick()
@@ -43,6 +44,7 @@ Public Class SharedDialogTests
     Public Sub SettingsStoresAndCreatesTheDefaultFolder()
         Dim folder As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "cg-settings", Guid.NewGuid().ToString("N"), "configs")
         Registry.CurrentUser.CreateSubKey("Software\BelteNex\ConfGen").Close()
+        wizard_active = False
         Dim wtos As WTOS = My.Forms.WTOS
         Modal.Expect(Of Settings)(Sub(f)
                                       f.TextBox1.Text = folder

@@ -2,7 +2,13 @@ Imports Microsoft.Win32
 
 ''' <summary>The start: registry key and language, the selection window, the update check.</summary>
 Public Class StartTests
+    Implements IDisposable
     Private Const KeyPath As String = "Software\BelteNex\ConfGen"
+
+    ''' <summary>Later starts in other tests run without the update check.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        SetKey("en-US", "1")
+    End Sub
 
     Private Shared Sub SetKey(ByVal language As String, ByVal noAutoUpdate As String)
         Registry.CurrentUser.DeleteSubKeyTree(KeyPath, False)
@@ -40,7 +46,6 @@ Public Class StartTests
             Assert.Equal("de", guilanguage)
             Assert.Equal("Deutsch", start.ComboBox1.Text)
         End Using
-        SetKey("en-US", "1")
     End Sub
 
     <Fact>
