@@ -378,7 +378,7 @@ Partial Public Class Linux
                                             value = "GMT + 9:00"
                                             ComboBox85.Text = value
                                         Case "gmt+08"
-                                            value = "=GMT + 8:00"
+                                            value = "GMT + 8:00"
                                             ComboBox85.Text = value
                                         Case "gmt+07"
                                             value = "GMT + 7:00"
@@ -658,7 +658,6 @@ Partial Public Class Linux
                                         ComboBox30.Text = value.ToUpper
                                         printertyp = "local"
                                     ElseIf value = "lpd" Then
-                                        ComboBox29.Text = value.ToUpper
                                         printertyp = "netz"
                                     ElseIf value = "smbprinter" Then
                                         ComboBox29.Text = value.ToUpper
@@ -675,8 +674,6 @@ Partial Public Class Linux
                                 ' own lines below.
                                 If array(0) = "printer" Then
                                     If printertyp = "local" Then
-                                        ComboBox30.Text = value
-                                        ComboBox30.Refresh()
                                         If key = "name" Then
                                             TextBox32.Text = value
                                         End If
@@ -837,12 +834,12 @@ Partial Public Class Linux
                                     ComboBox6.Refresh()
                                 End If
                                 If key = "keytype" Then
-                                    ComboBox6.Text = value
-                                    ComboBox6.Refresh()
+                                    ComboBox82.Text = value
+                                    ComboBox82.Refresh()
                                 End If
                                 If key = "keysize" Then
-                                    ComboBox6.Text = value
-                                    ComboBox6.Refresh()
+                                    ComboBox83.Text = value
+                                    ComboBox83.Refresh()
                                 End If
                                 If key = "key1" Then
                                     TextBox19.Text = value
@@ -1126,7 +1123,7 @@ Partial Public Class Linux
                                             ComboBox28.Text = "Brazilian"
                                         Case "bg,us"
                                             ComboBox28.Text = "Bulgarian"
-                                        Case "ca_enhanced "
+                                        Case "ca_enhanced"
                                             ComboBox28.Text = "Canadian Multilingual"
                                         Case "hr"
                                             ComboBox28.Text = "Croatian"
@@ -1223,7 +1220,7 @@ Partial Public Class Linux
                                             ComboBox29.Text = "Italian"
                                         Case "nl_nl.utf-8"
                                             ComboBox29.Text = "Dutch"
-                                        Case "tr_Ttr.utf-8"
+                                        Case "tr_tr.utf-8"
                                             ComboBox29.Text = "Turkish"
                                     End Select
                                     ComboBox29.Refresh()
@@ -1537,7 +1534,7 @@ Partial Public Class Linux
                                             value = "GMT + 9:00"
                                             ComboBox85.Text = value
                                         Case "gmt+08"
-                                            value = "=GMT + 8:00"
+                                            value = "GMT + 8:00"
                                             ComboBox85.Text = value
                                         Case "gmt+07"
                                             value = "GMT + 7:00"
@@ -1838,7 +1835,7 @@ Partial Public Class Linux
                                     TextBox37.Text = value
                                 End If
                                 If key = "autologin" Then
-                                    TextBox10.Text = value
+                                    TextBox39.Text = value
                                 End If
                                 If key = "disablevnc" Then
                                     CheckBox10.Checked = True
@@ -1889,7 +1886,6 @@ Partial Public Class Linux
                                         ComboBox30.Text = value.ToUpper
                                         printertyp = "local"
                                     ElseIf value = "lpd" Then
-                                        ComboBox29.Text = value.ToUpper
                                         printertyp = "netz"
                                     ElseIf value = "smbprinter" Then
                                         ComboBox29.Text = value.ToUpper
@@ -1903,8 +1899,6 @@ Partial Public Class Linux
                                 ' printer block.
                                 If array(0) = "printer" Then
                                     If printertyp = "local" Then
-                                        ComboBox30.Text = value
-                                        ComboBox30.Refresh()
                                         If key = "name" Then
                                             TextBox32.Text = value
                                         End If
@@ -2041,12 +2035,12 @@ Partial Public Class Linux
                                     ComboBox6.Refresh()
                                 End If
                                 If key = "keytype" Then
-                                    ComboBox6.Text = value
-                                    ComboBox6.Refresh()
+                                    ComboBox82.Text = value
+                                    ComboBox82.Refresh()
                                 End If
                                 If key = "keysize" Then
-                                    ComboBox6.Text = value
-                                    ComboBox6.Refresh()
+                                    ComboBox83.Text = value
+                                    ComboBox83.Refresh()
                                 End If
                                 If key = "key1" Then
                                     TextBox19.Text = value
@@ -2509,7 +2503,7 @@ Partial Public Class Linux
                                             End If
                                             If key = "autoconnect" Then
                                                 If value = "yes" Then
-                                                    ro.autoconnect = True
+                                                    ro.lxautoconnect = True
                                                 End If
                                             End If
                                             If key = "reconnect" Then
