@@ -777,8 +777,8 @@ Partial Public Class Linux
 
 
                                 ' The wireless keys below do not test array(0), so they match on
-                                ' any line. For example, a password pair on an smbprinter line
-                                ' fills both the SMB password box above and TextBox42 here.
+                                ' any line; only the password leaves the smbprinter line's own
+                                ' password to the SMB box above.
                                 If key = "device" Then
                                     ComboBox79.Text = value
                                     ComboBox79.Refresh()
@@ -807,7 +807,7 @@ Partial Public Class Linux
                                 End If
                                 ' The wireless password arrives lowercased, like every value on
                                 ' these lines.
-                                If key = "password" Then
+                                If key = "password" And array(0) <> "smbprinter" Then
                                     TextBox42.Text = value
                                 End If
                                 If key = "cacertificate" Then
@@ -2008,7 +2008,7 @@ Partial Public Class Linux
                                 If key = "identity" Then
                                     TextBox41.Text = value
                                 End If
-                                If key = "password" Then
+                                If key = "password" And array(0) <> "smbprinter" Then
                                     TextBox42.Text = value
                                 End If
                                 If key = "cacertificate" Then

@@ -47,9 +47,11 @@ Partial Public Class Linux
 
         '*************************** General 1
         ' One letter a boot device; the reader needs all three, so an empty second or third is N.
+        ' The boot order is read from its boxes: their handlers run on TextChanged, which Mono does
+        ' not raise when an entry is chosen again after the box was emptied (New).
         Dim boot As String = ""
-        If firstbootdrive <> "" Then
-            boot = BootLetter(firstbootdrive) & BootLetter(secondbootdrive) & BootLetter(thirdbootdrive)
+        If ComboBox153.Text <> "" Then
+            boot = BootLetter(ComboBox153.Text) & BootLetter(ComboBox154.Text) & BootLetter(ComboBox155.Text)
         End If
         sec = Keys("FileServer", fileserver) & Keys("RootPath", rootpath) & Keys("AutoLoad", Strings.Left(autoload, 1)) _
             & Keys("RapportServer", WDM) & Keys("FirmwareServer", firmwareserver) & Keys("FirmwareRootPath", firmwarerootpath) _
@@ -247,9 +249,10 @@ Partial Public Class Linux
         Print(filenumber, ini)
         FileClose(filenumber)
 
-        ' With displayconf only the working file is wanted (Display configured file reads it).
+        ' With displayconf only the working file is wanted (Display configured file reads it). An
+        ' existing wlx.ini is replaced (the copy with Windows' dialogs fails under Mono).
         If displayconf = False Then
-            My.Computer.FileSystem.CopyFile(ausgabe, ausgabepfad, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            My.Computer.FileSystem.CopyFile(ausgabe, ausgabepfad, True)
             My.Computer.FileSystem.DeleteFile(ausgabe)
             If GlobalVar.guilanguage = "en-US" Then : MessageBox.Show("The file wlx.ini was successfully created in folder " & filepath, "Save") : End If
             If GlobalVar.guilanguage = "de" Then : MessageBox.Show("Die Datei wlx.ini wurde erfolgreich im Ordner " & filepath & " gespeichert", "Speichern") : End If
@@ -258,14 +261,15 @@ Partial Public Class Linux
 
     ''' <summary>
     ''' One line of the "Name=value" pairs whose value is set, separated by spaces (names and values
-    ''' alternate in the arguments), or "" when none is set. A value with a space is quoted; the
-    ''' reader drops the quotes.
+    ''' alternate in the arguments), or "" when none is set. Values are not quoted: the reader
+    ''' turns quotes into NUL characters (Replace with Nothing), and it takes a value with spaces
+    ''' as it is.
     ''' </summary>
     Private Function Keys(ByVal ParamArray namesAndValues() As String) As String
         Dim pairs As String = ""
         For k As Integer = 0 To namesAndValues.Length - 2 Step 2
             If namesAndValues(k + 1) <> "" Then
-                pairs = pairs & " " & namesAndValues(k) & "=" & Quoted(namesAndValues(k + 1))
+                pairs = pairs & " " & namesAndValues(k) & "=" & namesAndValues(k + 1)
             End If
         Next
         If pairs = "" Then
@@ -282,17 +286,10 @@ Partial Public Class Linux
         Dim lines As String = "Connect=" & kind
         For k As Integer = 0 To namesAndValues.Length - 2 Step 2
             If namesAndValues(k + 1) <> "" Then
-                lines = lines & " \" & vbCrLf & namesAndValues(k) & "=" & Quoted(namesAndValues(k + 1))
+                lines = lines & " \" & vbCrLf & namesAndValues(k) & "=" & namesAndValues(k + 1)
             End If
         Next
         Return lines & vbCrLf & vbCrLf
-    End Function
-
-    Private Function Quoted(ByVal val As String) As String
-        If val.Contains(" ") Then
-            Return Chr(34) & val & Chr(34)
-        End If
-        Return val
     End Function
 
     ''' <summary>
@@ -476,6 +473,10 @@ Partial Public Class Linux
             lsshsessioncounter = 1 : lxdmcpsessioncounter = 1 : lvncsessioncounter = 1 : lnxsessioncounter = 1
             linux_ica_index = 0 : linux_rdp_index = 0 : linux_firefox_index = 0 : linux_tec_index = 0
             linux_ssh_index = 0 : linux_xdmcp_index = 0 : linux_vnc_index = 0 : linux_nx_index = 0
+            ' No session comes from an opened file any more (the Browser dialog counts only while
+            ' linux_ff_open is False).
+            linux_ica_open = False : linux_rdp_open = False : linux_ff_open = False : linux_tec_open = False
+            linux_ssh_open = False : linux_xdmcp_open = False : linux_vnc_open = False : linux_nx_open = False
             '******************************clear variables
             filepath = "" : fileserver = "" : rootpath = "" : autoload = "" : WDM = ""
             firmwareserver = "" : firmwarerootpath = "" : firmwareusername = "" : firmwarepassword = ""
@@ -510,6 +511,7 @@ Partial Public Class Linux
             hotkey7 = "" : hotkey7a = "" : hotkey8 = "" : hotkey8a = "" : hotkey9 = "" : hotkey9a = ""
             hotkey10 = "" : hotkey10a = "" : hotkey11 = "" : hotkey11a = "" : hotkey12 = "" : hotkey12a = ""
             hotkey13 = "" : hotkey13a = "" : hotkey14 = "" : hotkey14a = "" : hotkey15 = "" : hotkey15a = ""
+            hotkeyenable = False
             displayconf = False
         End If
         ' Always reset, so the next New asks again.
