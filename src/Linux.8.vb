@@ -1,5 +1,3 @@
-Imports System.IO
-
 Partial Public Class Linux
     Inherits System.Windows.Forms.Form
 
@@ -566,7 +564,7 @@ Partial Public Class Linux
         GlobalVar.displaywlx = True
 
         generate()
-        Dim sr As New StreamReader(ausgabe)
+        Dim sr As New System.IO.StreamReader(ausgabe)
         Dim content As String
         content = sr.ReadToEnd
         sr.Close()
