@@ -11,6 +11,7 @@ Public Class LinuxFormTests
         GlobalVar.guilanguage = "en-US"
         GlobalVar.newconfig = False
         GlobalVar.Cancled = False
+        GlobalVar.linux_ff_open = False
         Dim f As Linux = My.Forms.Linux
         f.Show()
         Return f
