@@ -38,7 +38,7 @@ Partial Class Suse_wizard
         Me.Label5 = New System.Windows.Forms.Label()
         Me.timezone = New System.Windows.Forms.ComboBox()
         Me.Label6 = New System.Windows.Forms.Label()
-        Me.region = New System.Windows.Forms.ComboBox()
+        Me.timezoneregion = New System.Windows.Forms.ComboBox()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.city = New System.Windows.Forms.ComboBox()
         Me.timemode = New System.Windows.Forms.CheckBox()
@@ -181,7 +181,7 @@ Partial Class Suse_wizard
         Me.GroupBox2.Controls.Add(Me.Label5)
         Me.GroupBox2.Controls.Add(Me.timezone)
         Me.GroupBox2.Controls.Add(Me.Label6)
-        Me.GroupBox2.Controls.Add(Me.region)
+        Me.GroupBox2.Controls.Add(Me.timezoneregion)
         Me.GroupBox2.Controls.Add(Me.Label7)
         Me.GroupBox2.Controls.Add(Me.city)
         Me.GroupBox2.Controls.Add(Me.timemode)
@@ -215,11 +215,11 @@ Partial Class Suse_wizard
         resources.ApplyResources(Me.Label6, "Label6")
         Me.Label6.Name = "Label6"
         '
-        'region
+        'timezoneregion
         '
-        resources.ApplyResources(Me.region, "region")
-        Me.region.FormattingEnabled = True
-        Me.region.Name = "region"
+        resources.ApplyResources(Me.timezoneregion, "timezoneregion")
+        Me.timezoneregion.FormattingEnabled = True
+        Me.timezoneregion.Name = "timezoneregion"
         '
         'Label7
         '
@@ -628,7 +628,7 @@ Partial Class Suse_wizard
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents timezone As System.Windows.Forms.ComboBox
     Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents region As System.Windows.Forms.ComboBox
+    Friend WithEvents timezoneregion As System.Windows.Forms.ComboBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents city As System.Windows.Forms.ComboBox
     Friend WithEvents timemode As System.Windows.Forms.CheckBox

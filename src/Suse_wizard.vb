@@ -56,18 +56,18 @@ Public Class Suse_wizard
 
     Private Sub timezone_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles timezone.TextChanged
         ' The regions of the chosen area, as the editor's region box of that area lists them.
-        region.Text = ""
-        region.Items.Clear()
+        timezoneregion.Text = ""
+        timezoneregion.Items.Clear()
         Dim k As Integer = Array.IndexOf(areas, timezone.Text)
         If k >= 0 Then
-            FillFrom(region, GetType(Linuxv7), regionbox(k))
+            FillFrom(timezoneregion, GetType(Linuxv7), regionbox(k))
         End If
     End Sub
 
-    Private Sub region_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles region.TextChanged
+    Private Sub timezoneregion_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles timezoneregion.TextChanged
         city.Text = ""
         city.Items.Clear()
-        Dim k As Integer = Array.IndexOf(cityregions, region.Text)
+        Dim k As Integer = Array.IndexOf(cityregions, timezoneregion.Text)
         If k >= 0 Then
             FillFrom(city, GetType(Linuxv7), citybox(k))
         End If
@@ -104,7 +104,7 @@ Public Class Suse_wizard
         Dim regions(15) As String
         Dim k As Integer = Array.IndexOf(areas, timezone.Text)
         If k >= 0 Then
-            regions(k) = region.Text
+            regions(k) = timezoneregion.Text
         End If
         GlobalVar.wizard_suse_timezoneregion1 = regions(0)
         GlobalVar.wizard_suse_timezoneregion2 = regions(1)
@@ -123,7 +123,7 @@ Public Class Suse_wizard
         GlobalVar.wizard_suse_timezoneregion15 = regions(14)
         GlobalVar.wizard_suse_timezoneregion16 = regions(15)
         Dim cities(3) As String
-        k = Array.IndexOf(cityregions, region.Text)
+        k = Array.IndexOf(cityregions, timezoneregion.Text)
         If k >= 0 Then
             cities(k) = city.Text
         End If

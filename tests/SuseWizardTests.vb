@@ -29,7 +29,7 @@ Public Class SuseWizardTests
         Dim w As Suse_wizard = StartWizard()
         w.keyboard.Text = "German"
         w.timezone.Text = "Europe"
-        w.region.Text = "Berlin"
+        w.timezoneregion.Text = "Berlin"
         w.rdsselect.Checked = True
         w.rdsip.Text = "rds.example"
         w.rdsuser.Text = "anna"
