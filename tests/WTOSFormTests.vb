@@ -20,6 +20,7 @@ Public Class WTOSFormTests
         Dim choose As Auswahl = My.Forms.Auswahl
         choose.Show()
         choose.use_wizard.Checked = False
+        GlobalVar.wizard_active = False
         If xenith Then choose.RadioButton7.Checked = True Else choose.RadioButton1.Checked = True
         choose.OK_Button.PerformClick()
         Assert.True(choose.IsDisposed)

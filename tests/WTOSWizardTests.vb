@@ -26,7 +26,10 @@ Public Class WTOSWizardTests
         choose.RadioButton1.Checked = True
         choose.use_wizard.Checked = True
         choose.OK_Button.PerformClick()
-        Using k As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\BelteNex\ConfGen")
+        ' OK stored "use wizard"; later tests open the selection window without it. The key is
+        ' written under the very name OK uses (doubled backslashes), or Mono keeps two copies of
+        ' it and OK's copy wins.
+        Using k As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\\BelteNex\\ConfGen", True)
             k.SetValue("UseWizard", "0")
         End Using
         Dim w As WTOS_wizard = My.Forms.WTOS_wizard
