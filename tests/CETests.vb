@@ -13,7 +13,7 @@ Public Class CETests
     Private Shared Function Editor() As CE
         GlobalVar.guilanguage = "en-US"
         ' Opening the form closes the selection window, whose making reads these.
-        Using k As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\BelteNex\ConfGen")
+        Using k As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\\BelteNex\\ConfGen")
             k.SetValue("Language", "en-US")
             k.SetValue("NoAutoUpdate", "1")
         End Using

@@ -77,7 +77,7 @@ Public Class DirComTests
     ''' <summary>The form as the selection window opens it.</summary>
     Private Shared Function Opened() As DirCom
         ' Opening the form closes the selection window, whose making reads these.
-        Using k As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\BelteNex\ConfGen")
+        Using k As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\\BelteNex\\ConfGen")
             k.SetValue("Language", "en-US")
             k.SetValue("NoAutoUpdate", "1")
         End Using

@@ -37,7 +37,7 @@ Public Class LinuxFormTests
 
     <Fact>
     Public Sub OpensFromTheSelectionWindowAndClosesIt()
-        Using k As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\BelteNex\ConfGen")
+        Using k As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\\BelteNex\\ConfGen")
             k.SetValue("NoAutoUpdate", "1")
             k.SetValue("UseWizard", "0")
         End Using
@@ -164,7 +164,7 @@ Public Class LinuxFormTests
     <Fact>
     Public Sub SettingsStoresTheFolderAndOpenStartsThere()
         Dim f As Linux = Editor()
-        Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\BelteNex\ConfGen").Close()
+        Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\\BelteNex\\ConfGen").Close()
         Dim folder As String = Path.Combine(Path.GetTempPath(), "linux" & Guid.NewGuid().ToString("N"), "configs")
         Modal.Expect(Of Settings)(Sub(d)
                                       d.TextBox1.Text = folder

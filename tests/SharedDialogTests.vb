@@ -43,7 +43,7 @@ Public Class SharedDialogTests
     <Fact>
     Public Sub SettingsStoresAndCreatesTheDefaultFolder()
         Dim folder As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "cg-settings", Guid.NewGuid().ToString("N"), "configs")
-        Registry.CurrentUser.CreateSubKey("Software\BelteNex\ConfGen").Close()
+        Registry.CurrentUser.CreateSubKey("Software\\BelteNex\\ConfGen").Close()
         wizard_active = False
         Dim wtos As WTOS = My.Forms.WTOS
         Modal.Expect(Of Settings)(Sub(f)
@@ -53,7 +53,7 @@ Public Class SharedDialogTests
         wtos.SettingsToolStripMenuItem.PerformClick()
         wtos.Close()
         Assert.True(System.IO.Directory.Exists(folder))
-        Using key As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\BelteNex\ConfGen")
+        Using key As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\\BelteNex\\ConfGen")
             Assert.Equal(folder, key.GetValue("DefaultPath"))
         End Using
     End Sub

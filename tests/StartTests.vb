@@ -3,7 +3,7 @@ Imports Microsoft.Win32
 ''' <summary>The start: registry key and language, the selection window, the update check.</summary>
 Public Class StartTests
     Implements IDisposable
-    Private Const KeyPath As String = "Software\BelteNex\ConfGen"
+    Private Const KeyPath As String = "Software\\BelteNex\\ConfGen"
 
     ''' <summary>Later starts in other tests run without the update check.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose

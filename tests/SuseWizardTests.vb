@@ -6,7 +6,7 @@ Public Class SuseWizardTests
 
     ''' <summary>The selection window with Linuxv7 and the wizard chosen, then OK.</summary>
     Private Shared Function StartWizard() As Suse_wizard
-        Dim k As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\BelteNex\ConfGen")
+        Dim k As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\\BelteNex\\ConfGen")
         k.SetValue("Language", "en-US")
         k.SetValue("NoAutoUpdate", "1")
         k.Close()

@@ -74,7 +74,7 @@ Public Class VianceTests
 
     <Fact>
     Public Sub OpensFromTheSelectionWindowAndClosesIt()
-        Using k As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\BelteNex\ConfGen")
+        Using k As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\\BelteNex\\ConfGen")
             k.SetValue("NoAutoUpdate", "1")
             k.SetValue("UseWizard", "0")
         End Using

@@ -8,7 +8,7 @@ Public Class WTOSFormTests
 
     ''' <summary>A new editor, in Xenith mode or not, as the selection window opens it.</summary>
     Private Shared Function Open(ByVal xenith As Boolean) As WTOS
-        Using k As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\BelteNex\ConfGen")
+        Using k As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\\BelteNex\\ConfGen")
             k.SetValue("NoAutoUpdate", "1")
             k.SetValue("UseWizard", "0")
         End Using

@@ -8,7 +8,7 @@ Imports System.Reflection
 Public Class WTOSWizardTests
 
     Private Shared Function OpenWizard() As WTOS_wizard
-        Using k As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\BelteNex\ConfGen")
+        Using k As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\\BelteNex\\ConfGen")
             k.SetValue("NoAutoUpdate", "1")
         End Using
         GlobalVar.guilanguage = "en-US"
