@@ -172,6 +172,9 @@ Public Class LinuxFormTests
                                   End Sub)
         f.SettingsToolStripMenuItem.PerformClick()
         Assert.True(Directory.Exists(folder))
+        Using k As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\\BelteNex\\ConfGen")
+            Assert.Equal(folder, k.GetValue("DefaultPath"))
+        End Using
         Assert.Equal(folder & "\", GlobalVar.settings_path)
         Assert.Equal(GlobalVar.settings_path, f.OpenFileDialog1.InitialDirectory)
     End Sub

@@ -1,6 +1,4 @@
-Imports Microsoft.Win32
-
-''' <summary>The shared dialogs, opened from the editors' menus, and the Settings job.</summary>
+''' <summary>The shared dialogs, opened from the editors' menus.</summary>
 Public Class SharedDialogTests
 
     Private Shared Function TextOf(ByVal dialog As Wizard_Tips) As String
@@ -37,24 +35,5 @@ Public Class SharedDialogTests
         My.Forms.General_Tips.Close()
         My.Forms.Feedback.Close()
         wtos.Close()
-    End Sub
-
-    ''' <summary>Settings stores the default folder and creates it, all folders of the path.</summary>
-    <Fact>
-    Public Sub SettingsStoresAndCreatesTheDefaultFolder()
-        Dim folder As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "cg-settings", Guid.NewGuid().ToString("N"), "configs")
-        Registry.CurrentUser.CreateSubKey("Software\\BelteNex\\ConfGen").Close()
-        wizard_active = False
-        Dim wtos As WTOS = My.Forms.WTOS
-        Modal.Expect(Of Settings)(Sub(f)
-                                      f.TextBox1.Text = folder
-                                      f.Button1.PerformClick()
-                                  End Sub)
-        wtos.SettingsToolStripMenuItem.PerformClick()
-        wtos.Close()
-        Assert.True(System.IO.Directory.Exists(folder))
-        Using key As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\\BelteNex\\ConfGen")
-            Assert.Equal(folder, key.GetValue("DefaultPath"))
-        End Using
     End Sub
 End Class
