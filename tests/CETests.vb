@@ -29,7 +29,7 @@ Public Class CETests
         Dim f As CE = My.Forms.CE
         f.Show()
         f.OpenFileDialog1.FileName = export
-        Modal.Expect(Function(d) d.GetType().Name = "DialogForm", Sub(d) d.AcceptButton.PerformClick())
+        Modal.ExpectDialogOk()
         f.CE_Load_Settings.PerformClick()
         Assert.Equal(export, f.TXT_Input_Settings_reg.Text)
         Return f
@@ -41,7 +41,7 @@ Public Class CETests
         Directory.CreateDirectory(folder)
         f.FolderBrowserDialog1.SelectedPath = folder
         Modal.Messages.Clear()
-        If answerFolder Then Modal.Expect(Function(d) d.GetType().Name = "DialogForm", Sub(d) d.AcceptButton.PerformClick())
+        If answerFolder Then Modal.ExpectDialogOk()
         Modal.ExpectMessage()
         Try
             f.GenerateToolStripMenuItem.PerformClick()

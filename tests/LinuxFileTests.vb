@@ -118,7 +118,7 @@ Public Class LinuxFileTests
         Directory.CreateDirectory(folder)
         GlobalVar.settings_path = folder
         Modal.Messages.Clear()
-        Modal.Expect(Function(d) d.GetType().Name = "DialogForm", Sub(d) d.AcceptButton.PerformClick())
+        Modal.ExpectDialogOk()
         Modal.ExpectMessage()
         f.GenerateToolStripMenuItem.PerformClick()
         Assert.Equal("The file wlx.ini was successfully created in folder " & folder, Modal.Messages(0))
@@ -181,7 +181,7 @@ Public Class LinuxFileTests
         f.NewToolStripMenuItem.PerformClick()
         GlobalVar.settings_path = Path.GetDirectoryName(ini)
         f.OpenFileDialog1.FileName = ini
-        Modal.Expect(Function(d) d.GetType().Name = "DialogForm", Sub(d) d.AcceptButton.PerformClick())
+        Modal.ExpectDialogOk()
         f.OpenToolStripMenuItem.PerformClick()
         Assert.Equal("fs1", f.TextBox1.Text)
         Assert.Equal("German", f.ComboBox28.Text)

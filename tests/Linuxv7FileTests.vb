@@ -95,7 +95,7 @@ Public Class Linuxv7FileTests
             System.IO.Directory.Delete(GlobalVar.settings_path, True)
         End If
         System.IO.Directory.CreateDirectory(GlobalVar.settings_path)
-        Modal.Expect(Function(d) d.GetType().Name = "DialogForm", Sub(d) d.AcceptButton.PerformClick())
+        Modal.ExpectDialogOk()
         Modal.ExpectMessage()
         f.GenerateToolStripMenuItem.PerformClick()
         Return System.IO.File.ReadAllText(System.IO.Path.Combine(GlobalVar.settings_path, "wlx.ini"))
@@ -104,7 +104,7 @@ Public Class Linuxv7FileTests
     ''' <summary>File, Open of the file the last Generate wrote.</summary>
     Private Shared Sub Open(ByVal f As Linuxv7)
         f.OpenFileDialog1.FileName = System.IO.Path.Combine(GlobalVar.settings_path, "wlx.ini")
-        Modal.Expect(Function(d) d.GetType().Name = "DialogForm", Sub(d) d.AcceptButton.PerformClick())
+        Modal.ExpectDialogOk()
         f.OpenToolStripMenuItem.PerformClick()
     End Sub
 

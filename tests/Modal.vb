@@ -23,6 +23,11 @@ Friend Module Modal
                                                                 End Sub)
     End Sub
 
+    ''' <summary>Answers the next common dialog (a folder or file dialog) with OK, as set beforehand.</summary>
+    Public Sub ExpectDialogOk()
+        Expect(Function(f) f.GetType().Name = "DialogForm", Sub(f) f.AcceptButton.PerformClick())
+    End Sub
+
     Public Sub Expect(ByVal match As Func(Of Form, Boolean), ByVal reply As Action(Of Form))
         pending.Add(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(match, reply))
         If poll Is Nothing Then

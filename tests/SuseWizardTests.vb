@@ -41,7 +41,7 @@ Public Class SuseWizardTests
         w.ffurl.Text = "http://intranet.example"
         w.ffdescription.Text = "intranet"
         ' The folder dialog is answered without a folder: the file goes to c:\.
-        Modal.Expect(Function(d) d.GetType().Name = "DialogForm", Sub(d) d.AcceptButton.PerformClick())
+        Modal.ExpectDialogOk()
         Modal.ExpectMessage()
         w.Button3.PerformClick()
 

@@ -56,7 +56,7 @@ Public Class VianceTests
         Directory.CreateDirectory(folder)
         GlobalVar.settings_path = folder
         Modal.Messages.Clear()
-        Modal.Expect(Function(d) d.GetType().Name = "DialogForm", Sub(d) d.AcceptButton.PerformClick())
+        Modal.ExpectDialogOk()
         Modal.ExpectMessage()
         f.GenerateToolStripMenuItem.PerformClick()
         Return Path.Combine(folder, "wlx.ini")
@@ -165,7 +165,7 @@ Public Class VianceTests
         f.NewToolStripMenuItem.PerformClick()
         GlobalVar.settings_path = Path.GetDirectoryName(ini)
         f.OpenFileDialog1.FileName = ini
-        Modal.Expect(Function(d) d.GetType().Name = "DialogForm", Sub(d) d.AcceptButton.PerformClick())
+        Modal.ExpectDialogOk()
         f.OpenToolStripMenuItem.PerformClick()
         Assert.Equal("fs1", f.TextBox1.Text)
         Assert.Equal("PXE - LAN", f.ComboBox153.Text)

@@ -70,7 +70,7 @@ Public Class WTOSFileTests
         Directory.CreateDirectory(folder)
         GlobalVar.settings_path = folder
         Modal.Messages.Clear()
-        Modal.Expect(Function(d) d.GetType().Name = "DialogForm", Sub(d) d.AcceptButton.PerformClick())
+        Modal.ExpectDialogOk()
         Modal.ExpectMessage()
         f.GenerateToolStripMenuItem.PerformClick()
         Assert.Equal("The file wnos.ini was successfully created in folder " & folder, Modal.Messages(0))
@@ -90,7 +90,7 @@ Public Class WTOSFileTests
     Private Shared Sub Open(ByVal f As WTOS, ByVal ini As String)
         GlobalVar.settings_path = Path.GetDirectoryName(ini)
         f.OpenFileDialog1.FileName = ini
-        Modal.Expect(Function(d) d.GetType().Name = "DialogForm", Sub(d) d.AcceptButton.PerformClick())
+        Modal.ExpectDialogOk()
         f.OpenToolStripMenuItem.PerformClick()
     End Sub
 
