@@ -7,10 +7,6 @@ Imports System.IO
 ''' </summary>
 Public Class LinuxFileTests
 
-    Private Shared Sub Pick(ByVal box As ComboBox, ByVal item As String)
-        box.SelectedIndex = box.Items.IndexOf(item)
-        Assert.Equal(item, box.Text)
-    End Sub
 
     ''' <summary>The editor as the program keeps it, cleared by New as a user confirms it.</summary>
     Private Shared Function Editor() As Linux

@@ -6,9 +6,6 @@ Imports System.IO
 ''' </summary>
 Public Class VianceTests
 
-    Private Shared Sub Pick(ByVal box As ComboBox, ByVal item As String)
-        box.SelectedIndex = box.Items.IndexOf(item)
-    End Sub
 
     ''' <summary>New, confirmed: every test starts from an empty editor.</summary>
     Private Shared Function Editor() As Viance

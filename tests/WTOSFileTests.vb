@@ -7,10 +7,6 @@ Imports System.IO
 ''' </summary>
 Public Class WTOSFileTests
 
-    Private Shared Sub Pick(ByVal box As ComboBox, ByVal item As String)
-        box.SelectedIndex = box.Items.IndexOf(item)
-        Assert.Equal(item, box.Text)
-    End Sub
 
     ''' <summary>A new editor (Xenith or not), cleared by New as a user confirms it.</summary>
     Friend Shared Function Editor() As WTOS

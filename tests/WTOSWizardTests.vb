@@ -37,10 +37,6 @@ Public Class WTOSWizardTests
         Return w
     End Function
 
-    Private Shared Sub Pick(ByVal box As ComboBox, ByVal item As String)
-        box.SelectedIndex = box.Items.IndexOf(item)
-        Assert.Equal(item, box.Text)
-    End Sub
 
     ''' <summary>
     ''' Keyboard, time zone, an application server with a published application and a remote
