@@ -7,7 +7,6 @@ Imports System.IO
 ''' </summary>
 Public Class LinuxFileTests
 
-
     ''' <summary>The editor as the program keeps it, cleared by New as a user confirms it.</summary>
     Private Shared Function Editor() As Linux
         GlobalVar.guilanguage = "en-US"

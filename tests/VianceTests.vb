@@ -6,7 +6,6 @@ Imports System.IO
 ''' </summary>
 Public Class VianceTests
 
-
     ''' <summary>New, confirmed: every test starts from an empty editor.</summary>
     Private Shared Function Editor() As Viance
         Dim f As Viance = My.Forms.Viance

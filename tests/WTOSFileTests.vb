@@ -7,7 +7,6 @@ Imports System.IO
 ''' </summary>
 Public Class WTOSFileTests
 
-
     ''' <summary>A new editor (Xenith or not), cleared by New as a user confirms it.</summary>
     Friend Shared Function Editor() As WTOS
         GlobalVar.guilanguage = "en-US"

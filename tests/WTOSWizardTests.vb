@@ -37,7 +37,6 @@ Public Class WTOSWizardTests
         Return w
     End Function
 
-
     ''' <summary>
     ''' Keyboard, time zone, an application server with a published application and a remote
     ''' desktop server with user and password: Finish, a folder, and the editor opens with those
