@@ -122,6 +122,7 @@ Public Class WTOSFileTests
             k.SetValue("UseWizard", "0")
         End Using
         GlobalVar.showsplash = False
+        GlobalVar.wizard_active = False
         My.Forms.WTOS = Nothing
         Dim choose As Auswahl = My.Forms.Auswahl
         choose.Show()
