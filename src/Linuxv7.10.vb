@@ -280,6 +280,16 @@ Partial Public Class Linuxv7
             AddKey(pairs, " ", "EnableLPD", If(CheckBox22.Checked, "yes", ""))
             sec = sec & vbCrLf & pairs
         End If
+        If smbhost <> "" And smbsharename <> "" Then
+            pairs = "Printer=SMBPrinter"
+            AddKey(pairs, " ", "SMBPrinter", "//" & smbhost & "/" & smbsharename)
+            AddKey(pairs, " ", "Name", smbprintername)
+            AddKey(pairs, " ", "UserName", smbuser)
+            AddKey(pairs, " ", "Password", smbpassword)
+            AddKey(pairs, " ", "Domain", smbdomain)
+            AddKey(pairs, " ", "Enable", If(CheckBox36.Checked, "yes", ""))
+            sec = sec & vbCrLf & pairs
+        End If
         ' The reader takes the class from the second item of the comma list; the form has no
         ' field for the first.
         If tpclass <> "" Then
@@ -823,6 +833,7 @@ Partial Public Class Linuxv7
             jdhost = ""
             jdname = ""
             jdprinterid = ""
+            smbhost = "" : smbsharename = "" : smbprintername = "" : smbuser = "" : smbpassword = "" : smbdomain = ""
             tpclass = ""
             wirelessdevice = ""
             mode = ""

@@ -397,6 +397,30 @@ Partial Public Class Linuxv7
         MTUsize = TextBox51.Text
     End Sub
 
+    Private Sub TextBox52_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox52.TextChanged
+        smbhost = TextBox52.Text
+    End Sub
+
+    Private Sub TextBox53_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox53.TextChanged
+        smbsharename = TextBox53.Text
+    End Sub
+
+    Private Sub TextBox54_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox54.TextChanged
+        smbuser = TextBox54.Text
+    End Sub
+
+    Private Sub TextBox55_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox55.TextChanged
+        smbpassword = TextBox55.Text
+    End Sub
+
+    Private Sub TextBox56_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox56.TextChanged
+        smbdomain = TextBox56.Text
+    End Sub
+
+    Private Sub TextBox57_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox57.TextChanged
+        smbprintername = TextBox57.Text
+    End Sub
+
     Private Sub TextBox202_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox202.TextChanged
         jdprinterid = TextBox202.Text
     End Sub

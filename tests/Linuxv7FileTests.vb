@@ -112,6 +112,8 @@ Public Class Linuxv7FileTests
     Public Sub GenerateWritesEverySettingAndSessionInTheReadersForm()
         Dim f As Linuxv7 = OpenEditor()
         Fill(f)
+        f.TextBox57.Text = "smb one" : f.TextBox56.Text = "office" : f.TextBox52.Text = "smb.example"
+        f.TextBox53.Text = "laser" : f.TextBox54.Text = "erin" : f.TextBox55.Text = "pw" : f.CheckBox36.Checked = True
         Dim ini As String = Generate(f)
         f.Close()
         For Each line As String In New String() {"FileServer=ftp.example", "Bootorder=UHP", "Privilege=Low", "LockDown=yes", "Keyboard=de", _
@@ -120,7 +122,8 @@ Public Class Linuxv7FileTests
                                                  "ScreenSaver=10 LockTerminal=yes", "TimeServer=time.example", "TimeFormat=""24-hour format""", _
                                                  "TimeZone=""Europe/Berlin"" ManualOverride=1", "TerminalName=client7", "SignOn=no", _
                                                  "VncPasswd=vncpw", "Printer=LPT1 Name=laser one Enable=yes", "Printer=LPD Host=lpd.example Queue=queue1", _
-                                                 "JetDirectPrinter=jet.example Name=jet one", "Device=wlan0 SSID=office net WepKey=1 Key1=key-one", _
+                                                 "JetDirectPrinter=jet.example Name=jet one", _
+                                                 "Printer=SMBPrinter SMBPrinter=//smb.example/laser Name=smb one UserName=erin Password=pw Domain=office Enable=yes", "Device=wlan0 SSID=office net WepKey=1 Key1=key-one", _
                                                  "PNLiteServer=pnlite.example", "Seamless=yes", "HotKey1Char=Ctrl", "HotKey1Shift=F5", "RDPClipboard=yes", _
                                                  "Browser.Homepage=http://home.example", _
                                                  "Connect=ICA \" & vbCrLf & "Host=ctx.example \" & vbCrLf & "Description=Mail \" & vbCrLf & "ICADrives=C,usb \" & vbCrLf & "LocalCopy=yes" & vbCrLf & vbCrLf, _
