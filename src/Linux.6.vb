@@ -162,9 +162,9 @@ Partial Public Class Linux
                         ' Splitting on "=" leaves each middle piece holding one value followed by
                         ' the next key: "a=1 b=2 c=3" becomes "a", "1 b", "2 c", "3". Piece 0 is
                         ' the first key. Each middle piece is split at its last space into a value
-                        ' and the next key. The final piece is the last value in full. A "="
-                        ' inside a value shifts every piece after it, so such values cannot be
-                        ' read from these lines.
+                        ' and the next key. The final piece is the last value in full. A middle
+                        ' piece with no space is the part of a value before its own "=", and is
+                        ' joined back to the piece after it.
                         array = line.Split("=".ToCharArray)
                         For i = 0 To array.GetUpperBound(0)
                             'cycle throu all param line by line and fill the values to the appropriate field
@@ -176,9 +176,8 @@ Partial Public Class Linux
                             If i = 0 Then
                                 key = array(0)
                             ElseIf i < array.GetUpperBound(0) Then ' span und wert in zerlegen, überprüfen ob value mit sapc 
-                                ' A middle piece must contain a space: with none, LastIndexOf
-                                ' returns -1 and Substring(0, -1) throws. Values in the middle may
-                                ' contain spaces, since only the last word is taken as the next
+                                If array(i).IndexOf(" ") < 0 Then array(i + 1) = array(i) & "=" & array(i + 1) : Continue For
+                                ' Values in the middle may contain spaces, since only the last word is taken as the next
                                 ' key. "desktop=my pic.jpg layout=x" gives desktop "my pic.jpg"
                                 ' and then layout "x".
                                 j = array(i).LastIndexOf(" ")

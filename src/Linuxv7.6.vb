@@ -133,9 +133,9 @@ Partial Public Class Linuxv7
                                     ' In a middle part the value is everything before the last
                                     ' space and the next key is everything after it. A value may
                                     ' therefore contain spaces but a key may not. A middle part
-                                    ' with no space gives ident = -1, and Substring(0, -1) throws
-                                    ' ArgumentOutOfRangeException. So every pair after the first
-                                    ' must be preceded by a space.
+                                    ' with no space is the part of a value before its own "=",
+                                    ' and is joined back to the part after it.
+                                    If line(x).IndexOf(" ") < 0 Then line(x + 1) = line(x) & "=" & line(x + 1) : Continue For
                                     ident = line(x).LastIndexOf(" ")
                                     value = line(x).Substring(0, ident)
                                     ' Trimming removes the spaces around the value. The tests

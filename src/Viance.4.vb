@@ -60,9 +60,8 @@ Partial Public Class Viance
                     ' every loaded value, passwords included, reaches the form in lower case.
                     orginaltext = line.ToLower.Replace(Chr(34), "")
 
-                    ' A value cannot contain "=", because each "=" starts a new segment. For
-                    ' example, "keyboard=de mousespeed=1" becomes "keyboard", "de mousespeed" and
-                    ' "1".
+                    ' Each "=" starts a new segment. For example, "keyboard=de mousespeed=1"
+                    ' becomes "keyboard", "de mousespeed" and "1".
                     temparray = orginaltext.Split("=".ToCharArray)
                     '************************* Special needs to modify *****************
                     For linecounter = 0 To temparray.GetUpperBound(0)
@@ -77,8 +76,9 @@ Partial Public Class Viance
                         ElseIf linecounter < temparray.GetUpperBound(0) Then
                             ' A middle segment holds a value followed by the next key, split at
                             ' the last space. In "hello world baud" the value is "hello world" and
-                            ' the next key is "baud". A middle segment must contain a space, or
-                            ' the Substring call below is given a length of -1.
+                            ' the next key is "baud". A middle segment with no space is the part
+                            ' of a value before its own "=", and is joined back to the next one.
+                            If temparray(linecounter).IndexOf(" ") < 0 Then temparray(linecounter + 1) = temparray(linecounter) & "=" & temparray(linecounter + 1) : Continue For
                             f = temparray(linecounter).LastIndexOf(" ")
                             ' Only the keys checked in this middle branch take effect when their
                             ' pair is not the last one on the line. These are bannermsg, the

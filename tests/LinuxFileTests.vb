@@ -170,6 +170,7 @@ Public Class LinuxFileTests
     Public Sub OpenBringsBackEverySettingAndSessionAndGenerateAgainGivesTheSameFile()
         Dim f As Linux = Editor()
         SetSettings(f)
+        f.TextBox7.Text = "http://intranet/start?lang=de"
         AddSessions(f)
         Dim ini As String = Generate(f)
         Modal.Expect(Of Clear_all)(Sub(c) c.Yes_Button.PerformClick())

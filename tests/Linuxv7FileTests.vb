@@ -171,6 +171,7 @@ Public Class Linuxv7FileTests
     Public Sub OpenBringsEverythingBackAndGenerateGivesTheSameFile()
         Dim f As Linuxv7 = OpenEditor()
         Fill(f)
+        f.TextBox7.Text = "http://home.example/start?lang=de"
         Dim first As String = Generate(f)
         Modal.Expect(Of Clear_all)(Sub(q) q.Yes_Button.PerformClick())
         f.NewToolStripMenuItem.PerformClick()

@@ -156,6 +156,7 @@ Public Class VianceTests
     Public Sub OpenBringsBackWhatGenerateWroteAndDisplayLoadedFileShowsIt()
         Dim f As Viance = Editor()
         SetEveryTab(f)
+        f.TextBox2.Text = "/wlx/site=berlin"
         Dim ini As String = Generate(f)
         Modal.Expect(Of Clear_all)(Sub(c) c.Yes_Button.PerformClick())
         f.NewToolStripMenuItem.PerformClick()
