@@ -155,6 +155,7 @@ Public Class WTOS_ICA
             icaunisession.Checked = entry.unisession
             logonmode.Text = entry.logonmode
             ' Decoded for display only. Saving re-encodes it while the box stays checked.
+            icausername.Text = entry.username
             If entry.encryptuser Then
                 Dim dec() As Byte
                 Dim req() As Byte
@@ -163,10 +164,10 @@ Public Class WTOS_ICA
                 dec = New Byte(133) {}
                 NFuseDecode(req, req.Length, dec)
                 Dim decoded As String = textEncoding.GetString(dec)
-                entry.username = Replace(decoded, vbNullChar, "")
+                icausername.Text = Replace(decoded, vbNullChar, "")
             End If
-            icausername.Text = entry.username
             encuser.Checked = entry.encryptuser
+            icapassword.Text = entry.password
             If entry.encryptpass Then
                 Dim dec() As Byte
                 Dim req() As Byte
@@ -175,9 +176,8 @@ Public Class WTOS_ICA
                 dec = New Byte(133) {}
                 NFuseDecode(req, req.Length, dec)
                 Dim decoded As String = textEncoding.GetString(dec)
-                entry.password = Replace(decoded, vbNullChar, "")
+                icapassword.Text = Replace(decoded, vbNullChar, "")
             End If
-            icapassword.Text = entry.password
             encpass.Checked = entry.encryptpass
             icadomain.Text = entry.domain
             icadirectory.Text = entry.directory

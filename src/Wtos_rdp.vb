@@ -198,6 +198,7 @@ Public Class WTOS_RDP
             Reducer.Checked = rdp.reducer
             Bandwidth.Checked = rdp.bandwidth
             Resolution.Text = rdp.resolution
+            Username.Text = rdp.username
             If rdp.encryptuser = True Then
                 Dim utf8bytes() As Byte
                 Dim encData_byte() As Byte
@@ -210,12 +211,11 @@ Public Class WTOS_RDP
                 ' the same 134-byte buffer, with the zero bytes removed afterwards.
                 NFuseDecode(utf8bytes, utf8bytes.Length, encData_byte)
                 encData_string = enc.GetString(encData_byte)
-                rdp.username = Replace(encData_string, vbNullChar, "", 1, -1, CompareMethod.Binary)
+                Username.Text = Replace(encData_string, vbNullChar, "", 1, -1, CompareMethod.Binary)
             End If
 
-            Username.Text = rdp.username
-
             encuser.Checked = rdp.encryptuser
+            Password.Text = rdp.password
             If rdp.encryptpass = True Then
                 Dim utf8bytes() As Byte
                 Dim encData_byte() As Byte
@@ -225,9 +225,8 @@ Public Class WTOS_RDP
                 ReDim encData_byte(133)
                 NFuseDecode(utf8bytes, utf8bytes.Length, encData_byte)
                 encData_string = enc.GetString(encData_byte)
-                rdp.password = Replace(encData_string, vbNullChar, "", 1, -1, CompareMethod.Binary)
+                Password.Text = Replace(encData_string, vbNullChar, "", 1, -1, CompareMethod.Binary)
             End If
-            Password.Text = rdp.password
             encpass.Checked = rdp.encryptpass
             Domain.Text = rdp.domain
             rdplogonbox.Checked = rdp.rdplogonbox

@@ -115,8 +115,8 @@ Public Class WTOSFormTests
 
     ''' <summary>
     ''' Two ICA sessions added (the second with an encoded user name), the second edited (its
-    ''' dialog shows the user name decoded), the first removed: row i of the list and entry i of
-    ''' the array stay the same session.
+    ''' dialog shows the user name decoded, a cancelled edit leaves it encoded), the first removed:
+    ''' row i of the list and entry i of the array stay the same session.
     ''' </summary>
     <Fact>
     Public Sub IcaSessionsAddEditRemoveKeepListAndArrayInStep()
@@ -152,6 +152,10 @@ Public Class WTOSFormTests
         Assert.Equal(Encoded("alice"), CType(GlobalVar.globalicaArray(1), GlobalVar.ica).username)
         Assert.Equal("Mail 2", f.ListView2.Items(1).SubItems(1).Text)
         Assert.Equal("Mail 2", CType(GlobalVar.globalicaArray(1), GlobalVar.ica).description)
+        ClickRow(f.ListView2, 1)
+        Modal.Expect(Of WTOS_ICA)(Sub(d) d.Button1.PerformClick())
+        f.Edit_WTOS_ICA.PerformClick()
+        Assert.Equal(Encoded("alice"), CType(GlobalVar.globalicaArray(1), GlobalVar.ica).username)
 
         ClickRow(f.ListView2, 0)
         f.Button7.PerformClick()
@@ -197,7 +201,8 @@ Public Class WTOSFormTests
 
     ''' <summary>
     ''' An RDP session added with an encoded password, a second added and edited in its dialog
-    ''' (which shows the password decoded), the first removed, a cancelled edit changing nothing.
+    ''' (which shows the password decoded), a cancelled edit changing nothing, not even the encoded
+    ''' password, the first removed.
     ''' </summary>
     <Fact>
     Public Sub RdpSessionsAddEditRemoveKeepListAndArrayInStep()
@@ -230,14 +235,15 @@ Public Class WTOSFormTests
         Assert.Equal("ts9", f.ListView1.Items(0).SubItems(2).Text)
         Assert.Equal("ts9", CType(GlobalVar.globalrdpArray(0), GlobalVar.rdp).host)
 
-        ClickRow(f.ListView1, 1)
+        ClickRow(f.ListView1, 0)
         Modal.Expect(Of WTOS_RDP)(Sub(d)
                                       d.Host.Text = "changed"
                                       d.Button2.PerformClick()
                                   End Sub)
         f.Edit_WTOS_RDP.PerformClick()
-        Assert.Equal("ts2", f.ListView1.Items(1).SubItems(2).Text)
-        Assert.Equal("ts2", CType(GlobalVar.globalrdpArray(1), GlobalVar.rdp).host)
+        Assert.Equal("ts9", f.ListView1.Items(0).SubItems(2).Text)
+        Assert.Equal("ts9", CType(GlobalVar.globalrdpArray(0), GlobalVar.rdp).host)
+        Assert.Equal(Encoded("secret"), CType(GlobalVar.globalrdpArray(0), GlobalVar.rdp).password)
 
         ClickRow(f.ListView1, 0)
         f.Button5.PerformClick()
