@@ -238,6 +238,11 @@ Partial Public Class Viance
             NumericUpDown2.Value = "0"
             NumericUpDown3.Value = "0"
             NumericUpDown4.Value = "0"
+            ' The text too: Open sets the boxes' text, and only a change of it reaches the fields.
+            NumericUpDown1.Text = "0"
+            NumericUpDown2.Text = "0"
+            NumericUpDown3.Text = "0"
+            NumericUpDown4.Text = "0"
             '******************************clear variables
             filepath = ""
             fileserver = ""

@@ -157,6 +157,7 @@ Public Class VianceTests
         Dim f As Viance = Editor()
         SetEveryTab(f)
         f.TextBox2.Text = "/wlx/site=berlin"
+        f.NumericUpDown3.Text = "7"
         Dim ini As String = Generate(f)
         Modal.Expect(Of Clear_all)(Sub(c) c.Yes_Button.PerformClick())
         f.NewToolStripMenuItem.PerformClick()
@@ -178,6 +179,11 @@ Public Class VianceTests
         f.DisplayLoadedFileToolStripMenuItem.PerformClick()
         Assert.Equal(File.ReadAllText(ini), shown)
         ' Generated again, the file is the same: every setting came back into its field too.
+        Assert.Equal(File.ReadAllText(ini), File.ReadAllText(Generate(f)))
+        ' So after a second Open of the same file.
+        f.OpenFileDialog1.FileName = ini
+        Modal.ExpectDialogOk()
+        f.OpenToolStripMenuItem.PerformClick()
         Assert.Equal(File.ReadAllText(ini), File.ReadAllText(Generate(f)))
     End Sub
 
