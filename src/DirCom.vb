@@ -154,6 +154,9 @@ Public Class DirCom
         If Btn_LX_Execute.Checked = True Then
             clnt_execute()
         End If
+        If Btn_LX_Change.Checked = True Then
+            clnt_change()
+        End If
 
 
     End Sub
@@ -293,7 +296,6 @@ Public Class DirCom
 
 
                 Loop While received <> 0
-                sock.EndConnect(ipep)
             Catch e As Exception
                 message = e.Message
             Finally

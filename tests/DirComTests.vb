@@ -127,7 +127,7 @@ Public Class DirComTests
             Dim f As DirCom = Form("127.0.0.1", "", tc.Port)
             Try
                 f.Btn_WTOS_Shutdown.Checked = True
-                Assert.StartsWith("Shutdown has been send", Send(f))
+                Assert.Equal("Shutdown has been send with following message received:" & vbCrLf, Send(f))
                 Assert.Equal({"&V52&CI=59|RB=0|MT=3||HS=1.1.1.1|"}, tc.Received("127.0.0.1"))
                 Assert.Empty(tc.Received("127.0.0.2"))
             Finally
@@ -179,7 +179,7 @@ Public Class DirComTests
         End Using
     End Sub
 
-    ''' <summary>Linux: Reboot, then Execute, which sends the payload of the last reboot.</summary>
+    ''' <summary>Linux: Reboot, then Execute and Change, which send the payload of the last reboot.</summary>
     <Fact>
     Public Sub LinuxRebootThenExecuteSendTheRebootPayload()
         Using tc As New Clients("127.0.0.1")
@@ -190,7 +190,9 @@ Public Class DirComTests
                 Assert.StartsWith("Reboot has been send", Send(f))
                 f.Btn_LX_Execute.Checked = True
                 Assert.StartsWith("Execute has been send", Send(f))
-                Assert.Equal({"&V52&CI=59|RB=1", "&V52&CI=59|RB=1"}, tc.Received("127.0.0.1"))
+                f.Btn_LX_Change.Checked = True
+                Assert.StartsWith("Change has been send", Send(f))
+                Assert.Equal({"&V52&CI=59|RB=1", "&V52&CI=59|RB=1", "&V52&CI=59|RB=1"}, tc.Received("127.0.0.1"))
             Finally
                 f.Close()
             End Try
