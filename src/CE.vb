@@ -68,8 +68,8 @@ Public Class CE
             Dim encoding As System.Text.Encoding = Nothing
             encoding = System.Text.Encoding.Unicode
             Dim source As System.IO.FileStream = System.IO.File.OpenRead(filePath)
-            ' ReDim takes an upper bound, so the buffer is one byte longer than the file.
-            ReDim buffer(CInt(source.Length))
+            ' ReDim takes an upper bound, so the buffer ends at the file's length less one.
+            ReDim buffer(CInt(source.Length) - 1)
             Dim blob As String
             Dim line As String = ""
             blob = ""
@@ -496,15 +496,19 @@ Public Class CE
     Private Sub webupdate()
         Dim http_result As String
         http_result = ReadHTMFile("")
-        ' The response needs at least three dot-separated parts, or vals(1) or vals(2) is out of
-        ' range.
-        vals = http_result.Split(".")
+        ' Only a reply ending in OK is version data; ReadHTMFile returns an error text otherwise.
+        If Not http_result.EndsWith("OK") Then
+            MessageBox.Show("No network connection or website unavailable")
+            Exit Sub
+        End If
+        ' A reply holding "|" is split on "|" only, any other on ".".
+        vals = http_result.Split(If(http_result.Contains("|"), "|", "."))
         Dim version_now As Integer = My.Application.Info.Version.Major & My.Application.Info.Version.Minor & My.Application.Info.Version.Build & My.Application.Info.Version.Revision
         Dim version_new As Integer = vals(0) & vals(1) & vals(2)
         If version_now >= version_new Then
             MessageBox.Show("You already have the latest version")
         Else
-            Dim Window As New Update("Please update. Latest version is " + http_result)
+            Dim Window As New Update("Please update. Latest version is " & vals(0) & "." & vals(1) & "." & vals(2))
 
             Dim DR As DialogResult
             DR = Window.ShowDialog()

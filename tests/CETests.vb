@@ -100,6 +100,11 @@ Public Class CETests
             Assert.True(Holds(bundle, "[HKEY_LOCAL_MACHINE\ImageUpgrade\Temp]"))
             Assert.True(Holds(bundle, "[HKEY_LOCAL_MACHINE\ImageUpgradeBackup\Addons\X]"))
             Assert.True(Holds(bundle, """Home""=""intranet.example"""))
+            ' setting9999.reg, the bundle's entry "name size" and its bytes, ends in the export's last line.
+            Dim bundled As String = System.Text.Encoding.GetEncoding(28591).GetString(bundle)
+            Dim entry As Integer = bundled.IndexOf(vbLf, bundled.IndexOf("setting9999.reg ")) + 1
+            Dim size As Integer = CInt(bundled.Substring(bundled.IndexOf("setting9999.reg ") + 16, entry - bundled.IndexOf("setting9999.reg ") - 17))
+            Assert.EndsWith("""Home""=""intranet.example""", System.Text.Encoding.Unicode.GetString(bundle, entry, size).TrimEnd(vbCr(0), vbLf(0)))
             Assert.False(Holds(bundle, "; exported"))
             Assert.False(System.IO.File.Exists(Path.Combine(Application.StartupPath, "setting9999.reg")))
 
@@ -108,6 +113,25 @@ Public Class CETests
             Assert.Equal("", f.TXT_Company_name.Text)
             Assert.Equal(1D, f.TXT_Addon_Build.Value)
         Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ''' <summary>Help, Check for updates with the server down: the message, and the form stays open.</summary>
+    <Fact>
+    Public Sub CheckForUpdatesWithTheServerDownShowsTheMessage()
+        Dim f As CE = Editor()
+        Dim proxy As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
+        Try
+            ' A proxy that nothing listens on: the request fails as with no network.
+            Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:9")
+            Modal.Messages.Clear()
+            Modal.ExpectMessage()
+            f.CheckForUpdatesToolStripMenuItem.PerformClick()
+            Assert.Equal({"No network connection or website unavailable"}, Modal.Messages)
+            Assert.True(f.Visible)
+        Finally
+            Net.WebRequest.DefaultWebProxy = proxy
             Done(f)
         End Try
     End Sub
