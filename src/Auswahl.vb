@@ -321,22 +321,22 @@ Public Class Auswahl
                     Next
                 End If
 
-                ' Only en-US and de show an update notice. The fr and es languages get none.
+                ' Only en-US and de show an update notice. The fr and es languages get none. The
+                ' notice is shown on the window's own thread when the work is done.
                 Select Case guilanguage
                     Case "en-US"
-                        Dim myUpdateform As New Update("Please update. Latest version is " & sVersion & vbCrLf & vbCrLf & "New in this release:" & vbCrLf & changes)
-                        Dim myResult As DialogResult = myUpdateform.ShowDialog()
-                        'Handle the dialog's result  (takes the user's choice)
-                        If myResult = System.Windows.Forms.DialogResult.OK Then
-                        End If
+                        e.Result = "Please update. Latest version is " & sVersion & vbCrLf & vbCrLf & "New in this release:" & vbCrLf & changes
                     Case "de"
-                        Dim myUpdateform As New Update("Bitte aktualisieren. Die aktuelle Version ist " & sVersion & vbCrLf & vbCrLf & "Neu in dieser Version:" & vbCrLf & changes)
-                        Dim myResult As DialogResult = myUpdateform.ShowDialog()
-                        'Handle the dialog's result  (takes the user's choice)
-                        If myResult = System.Windows.Forms.DialogResult.OK Then
-                        End If
+                        e.Result = "Bitte aktualisieren. Die aktuelle Version ist " & sVersion & vbCrLf & vbCrLf & "Neu in dieser Version:" & vbCrLf & changes
                 End Select
             End If
+        End If
+    End Sub
+
+    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error Is Nothing AndAlso e.Result IsNot Nothing Then
+            Dim myUpdateform As New Update(e.Result)
+            myUpdateform.ShowDialog()
         End If
     End Sub
 

@@ -62,12 +62,27 @@ Public Class StartTests
         My.Forms.DirCom.Close()
     End Sub
 
-    ''' <summary>The update check at start shows Update for a newer version, with its changes.</summary>
+    ''' <summary>
+    ''' The update check at start shows Update for a newer version, with its changes, on the
+    ''' window's own thread while the splash shows; the selection window opens after it.
+    ''' </summary>
     <Fact>
     Public Sub UpdateCheckAtStartShowsANewerVersion()
         SetKey("en-US", "0")
         VersionServer.Serve("9|9|9|Fix A|OK")
-        Dim message As String = WaitForUpdate(New Auswahl())
+        Dim message As String = Nothing
+        Dim onOwnThread As Boolean = False
+        Modal.Expect(Of Update)(Sub(u)
+                                    onOwnThread = Not u.InvokeRequired
+                                    message = u.RichTextBox1.Text
+                                    u.Invoke(New Action(AddressOf u.Close))
+                                End Sub)
+        showsplash = True
+        Using start As New Auswahl()
+            start.Show()
+            Assert.True(start.Visible)
+        End Using
+        Assert.True(onOwnThread)
         Assert.Contains("9.9.9", message)
         Assert.Contains("Fix A", message)
     End Sub
@@ -77,6 +92,27 @@ Public Class StartTests
         SetKey("en-US", "0")
         VersionServer.Serve("0|1|0|Old|OK")
         Assert.Null(WaitForUpdate(New Auswahl()))
+    End Sub
+
+    ''' <summary>Donate hands its address to the desktop's opener (xdg-open, which starts BROWSER).</summary>
+    <Fact>
+    Public Sub DonateHandsItsAddressToTheOpener()
+        SetKey("en-US", "1")
+        Dim folder As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "donate" & Guid.NewGuid().ToString("N"))
+        System.IO.Directory.CreateDirectory(folder)
+        Dim browser As String = System.IO.Path.Combine(folder, "browser")
+        System.IO.File.WriteAllText(browser, "#!/bin/sh" & vbLf & "echo ""$1"" > """ & folder & "/opened""" & vbLf)
+        Process.Start("chmod", "+x """ & browser & """").WaitForExit()
+        Environment.SetEnvironmentVariable("BROWSER", browser)
+        Using start As New Auswahl()
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(start.Label2, {EventArgs.Empty})
+        End Using
+        Dim opened As String = System.IO.Path.Combine(folder, "opened")
+        Dim waited As Stopwatch = Stopwatch.StartNew()
+        While Not System.IO.File.Exists(opened) And waited.ElapsedMilliseconds < 10000
+            Threading.Thread.Sleep(50)
+        End While
+        Assert.StartsWith("https://www.paypal.com/cgi-bin/webscr?cmd=_s-xclick&hosted_button_id=", System.IO.File.ReadAllText(opened))
     End Sub
 
     ''' <summary>Waits for the Update dialog that the background check opens, and closes it.</summary>
