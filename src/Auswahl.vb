@@ -333,10 +333,14 @@ Public Class Auswahl
         End If
     End Sub
 
+    ''' <summary>
+    ''' The notice stays open beside the splash and the selection window, which go on as they did
+    ''' while the worker held it; a modal notice inside the splash's modal loop stops it closing.
+    ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         If e.Error Is Nothing AndAlso e.Result IsNot Nothing Then
             Dim myUpdateform As New Update(e.Result)
-            myUpdateform.ShowDialog()
+            myUpdateform.Show()
         End If
     End Sub
 

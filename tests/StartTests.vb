@@ -64,27 +64,22 @@ Public Class StartTests
 
     ''' <summary>
     ''' The update check at start shows Update for a newer version, with its changes, on the
-    ''' window's own thread while the splash shows; the selection window opens after it.
+    ''' window's own thread while the splash shows; the selection window opens while it is open.
     ''' </summary>
     <Fact>
     Public Sub UpdateCheckAtStartShowsANewerVersion()
         SetKey("en-US", "0")
         VersionServer.Serve("9|9|9|Fix A|OK")
-        Dim message As String = Nothing
-        Dim onOwnThread As Boolean = False
-        Modal.Expect(Of Update)(Sub(u)
-                                    onOwnThread = Not u.InvokeRequired
-                                    message = u.RichTextBox1.Text
-                                    u.Invoke(New Action(AddressOf u.Close))
-                                End Sub)
         showsplash = True
         Using start As New Auswahl()
             start.Show()
             Assert.True(start.Visible)
+            Dim notice As Update = Application.OpenForms.OfType(Of Update)().Single()
+            Assert.False(notice.InvokeRequired)
+            Assert.Contains("9.9.9", notice.RichTextBox1.Text)
+            Assert.Contains("Fix A", notice.RichTextBox1.Text)
+            notice.Close()
         End Using
-        Assert.True(onOwnThread)
-        Assert.Contains("9.9.9", message)
-        Assert.Contains("Fix A", message)
     End Sub
 
     <Fact>
