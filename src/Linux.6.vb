@@ -177,9 +177,9 @@ Partial Public Class Linux
                                 key = array(0)
                             ElseIf i < array.GetUpperBound(0) Then ' span und wert in zerlegen, überprüfen ob value mit sapc 
                                 If array(i).IndexOf(" ") < 0 Then array(i + 1) = array(i) & "=" & array(i + 1) : Continue For
-                                ' Values in the middle may contain spaces, since only the last word is taken as the next
-                                ' key. "desktop=my pic.jpg layout=x" gives desktop "my pic.jpg"
-                                ' and then layout "x".
+                                ' Values in the middle may contain spaces, since only the last
+                                ' word is taken as the next key. "desktop=my pic.jpg layout=x"
+                                ' gives desktop "my pic.jpg" and then layout "x".
                                 j = array(i).LastIndexOf(" ")
                                 value = array(i).Substring(0, j).Trim
                                 ' The middle and last positions each have their own list of keys.

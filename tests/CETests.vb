@@ -102,8 +102,9 @@ Public Class CETests
             Assert.True(Holds(bundle, """Home""=""intranet.example"""))
             ' setting9999.reg, the bundle's entry "name size" and its bytes, ends in the export's last line.
             Dim bundled As String = System.Text.Encoding.GetEncoding(28591).GetString(bundle)
-            Dim entry As Integer = bundled.IndexOf(vbLf, bundled.IndexOf("setting9999.reg ")) + 1
-            Dim size As Integer = CInt(bundled.Substring(bundled.IndexOf("setting9999.reg ") + 16, entry - bundled.IndexOf("setting9999.reg ") - 17))
+            Dim head As Integer = bundled.IndexOf("setting9999.reg ")
+            Dim entry As Integer = bundled.IndexOf(vbLf, head) + 1
+            Dim size As Integer = CInt(bundled.Substring(head + 16, entry - head - 17))
             Assert.EndsWith("""Home""=""intranet.example""", System.Text.Encoding.Unicode.GetString(bundle, entry, size).TrimEnd(vbCr(0), vbLf(0)))
             Assert.False(Holds(bundle, "; exported"))
             Assert.False(System.IO.File.Exists(Path.Combine(Application.StartupPath, "setting9999.reg")))
