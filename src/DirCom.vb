@@ -85,6 +85,7 @@ Public Class DirCom
             endport = "80"
         End If
         net = Nothing
+        message = Nothing
         Dim pattern As String
         ' Splits an address into its first three octets (ip) and its last octet (lastokt), e.g.
         ' "w.x.y.20" gives net "w.x.y" and "20". Only the start address supplies net. From the end
@@ -240,8 +241,7 @@ Public Class DirCom
 
             Catch e As Exception
                 ' An error from one host does not stop the range, and only the text of the last
-                ' one is kept. message is a field that is not reset between sends, so the box can
-                ' show text from an earlier send.
+                ' one is kept. SendBtn_Click clears message before each send.
                 message = e.Message
             Finally
                 sock.close()

@@ -103,13 +103,21 @@ Public Class DirComTests
         Return Modal.Messages(0)
     End Function
 
+    ''' <summary>A send to an address where nothing listens reports the error; the next send,
+    ''' which works, reports none.</summary>
     <Fact>
     Public Sub RebootReachesEveryClientOfTheRange()
         Using tc As New Clients("127.0.0.1", "127.0.0.2", "127.0.0.3", "127.0.0.4")
-            Dim f As DirCom = Form("127.0.0.1", "127.0.0.3", tc.Port)
+            Dim f As DirCom = Form("127.0.0.5", "", tc.Port)
             Try
                 f.Btn_WTOS_Reboot.Checked = True
-                Assert.StartsWith("Reboot has been send", Send(f))
+                Dim sent As String = "Reboot has been send with following message received:" & vbCrLf
+                Dim refused As String = Send(f)
+                Assert.StartsWith(sent, refused)
+                Assert.NotEqual(sent, refused)
+                f.start_URI.Text = "127.0.0.1"
+                f.end_URI.Text = "127.0.0.3"
+                Assert.Equal(sent, Send(f))
                 For Each a As String In {"127.0.0.1", "127.0.0.2", "127.0.0.3"}
                     Assert.Equal({"&V52&CI=59|RB=1"}, tc.Received(a))
                 Next
