@@ -521,34 +521,35 @@ Module GlobalVar
 #End Region
     Public Sub WakeOnLAN(ByVal MACAddress As String)
 
-        Dim ipdp As New Net.Sockets.UdpClient
-        Dim pkt As Integer = 0
-        ' An upper bound of 1024 gives 1025 bytes, but Send passes 1024, so the last byte is never
-        ' sent.
-        Dim ipdu(1024) As Byte
-        Dim tmp As Integer = 0
+        Using ipdp As New Net.Sockets.UdpClient
+            Dim pkt As Integer = 0
+            ' An upper bound of 1024 gives 1025 bytes, but Send passes 1024, so the last byte is never
+            ' sent.
+            Dim ipdu(1024) As Byte
+            Dim tmp As Integer = 0
 
-        ' Connect only fixes the default remote endpoint, so the Send below needs no address.
-        ipdp.Connect("255.255.255.255", 12287)
-        ipdp.Client.SetSocketOption(Net.Sockets.SocketOptionLevel.Socket, Net.Sockets.SocketOptionName.Broadcast, 0)
-        ' pkt is increased before each write, so byte 0 stays 0 and the 0xFF bytes land at 1–6.
-        For i As Integer = 0 To 5
-            pkt += 1
-            ipdu(pkt) = &HFF
-        Next
-
-        ' tmp is reset for every copy, so each pass reads characters 0–11 again. 16 copies × 6
-        ' bytes = 96 bytes, written at 7–102.
-        For i As Integer = 0 To 15
-            tmp = 0
-            For j As Integer = 0 To 5
+            ipdp.Client.SetSocketOption(Net.Sockets.SocketOptionLevel.Socket, Net.Sockets.SocketOptionName.Broadcast, 1)
+            ' Connect only fixes the default remote endpoint, so the Send below needs no address.
+            ipdp.Connect("255.255.255.255", 12287)
+            ' pkt is increased before each write, so byte 0 stays 0 and the 0xFF bytes land at 1–6.
+            For i As Integer = 0 To 5
                 pkt += 1
-                ipdu(pkt) = Byte.Parse(MACAddress.Substring(tmp, 2), Globalization.NumberStyles.HexNumber)
-                tmp += 2
+                ipdu(pkt) = &HFF
             Next
-        Next
-        ' The 1024 bytes sent are one leading zero, 102 payload bytes and 921 zeros. Socket errors
-        ' are not caught and reach the caller.
-        ipdp.Send(ipdu, 1024)
+
+            ' tmp is reset for every copy, so each pass reads characters 0–11 again. 16 copies × 6
+            ' bytes = 96 bytes, written at 7–102.
+            For i As Integer = 0 To 15
+                tmp = 0
+                For j As Integer = 0 To 5
+                    pkt += 1
+                    ipdu(pkt) = Byte.Parse(MACAddress.Substring(tmp, 2), Globalization.NumberStyles.HexNumber)
+                    tmp += 2
+                Next
+            Next
+            ' The 1024 bytes sent are one leading zero, 102 payload bytes and 921 zeros. Socket
+            ' errors are not caught and reach the caller.
+            ipdp.Send(ipdu, 1024)
+        End Using
     End Sub
 End Module
