@@ -71,7 +71,7 @@ Public Class Linux_Firefox
 
         Cancled = True
 
-        If linux_firefox_index > 0 Then
+        If linux_firefox_edit AndAlso linux_ff_open = False Then
             linux_firefox_index = linux_firefox_index + 1
         End If
 
