@@ -16,7 +16,7 @@ Public Class Linux_ICA
 
 		Cancled = True
 		' Restores the count lowered by Load in edit mode.
-		If linux_ica_index > 0 Then
+		If linux_ica_edit = True Then
 			linux_ica_index += 1
 		End If
 		Me.Close()
@@ -165,6 +165,7 @@ Public Class Linux_ICA
 		End If
 		' Set whatever the dialog returns; callers always clear the other field.
 		ica_app_host = True
+		newicaapphost.Dispose()
 		newicaapphost = Nothing
 
 	End Sub
