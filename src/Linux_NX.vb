@@ -46,7 +46,7 @@ Public Class Linux_NX
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Cancled = True
-        If linux_nx_index > 0 Then
+        If linux_nx_edit Then
             linux_nx_index = linux_nx_index + 1
         End If
 
