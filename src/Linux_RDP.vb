@@ -90,7 +90,7 @@ Public Class Linux_RDP
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' Marks that the dialog was closed without saving.
         Cancled = True
-        If linux_rdp_index > 0 Then
+        If linux_rdp_edit = True Then
             linux_rdp_index += 1
         End If
         Me.Close()
