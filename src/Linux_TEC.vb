@@ -79,7 +79,7 @@ Public Class Linux_TEC
 
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
         Cancled = True
-        If linux_tec_index > 0 Then
+        If linux_tec_edit = True Then
             linux_tec_index = linux_tec_index + 1
         End If
         Me.Close()
