@@ -53,7 +53,7 @@ Public Class Linux_VNC
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         GlobalVar.Cancled = True
-        If GlobalVar.linux_vnc_index > 0 Then
+        If GlobalVar.linux_vnc_edit = True Then
             GlobalVar.linux_vnc_index += 1
         End If
 
