@@ -58,7 +58,7 @@ Public Class Linux_XDMCP
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         GlobalVar.Cancled = True
-        If GlobalVar.linux_xdmcp_index > 0 Then
+        If GlobalVar.linux_xdmcp_edit = True Then
             GlobalVar.linux_xdmcp_index = GlobalVar.linux_xdmcp_index + 1
         End If
         Me.Close()
