@@ -23,6 +23,7 @@ Partial Public Class Linuxv7
             Dim sr As New System.IO.StreamReader(OpenFileDialog1.FileName)
             Dim content As String
             content = sr.ReadToEnd
+            sr.Close()
             Dim Ergebnis As DialogResult
             Dim displayread As New Display_opened_file(content)
 
