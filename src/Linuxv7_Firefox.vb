@@ -59,7 +59,7 @@ Public Class Linuxv7_Firefox
     End Sub
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         Cancled = True
-        If linux_firefox_index > 0 Then
+        If linux_firefox_edit = True Then
             linux_firefox_index += 1
         End If
         Me.Close()
