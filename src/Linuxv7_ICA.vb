@@ -224,8 +224,8 @@ Public Class Linuxv7_ICA
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' This tells the caller that nothing was saved.
         GlobalVar.Cancled = True
-        ' The counter is raised only when it is above zero, so a count of 0 stays at 0.
-        If GlobalVar.linux_ica_index > 0 Then
+        ' The counter is raised only in edit mode, undoing the decrease made when the form loaded.
+        If GlobalVar.linux_ica_edit = True Then
             GlobalVar.linux_ica_index = GlobalVar.linux_ica_index + 1
         End If
 
