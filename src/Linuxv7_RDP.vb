@@ -71,7 +71,7 @@ Public Class Linuxv7_RDP
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Cancled = True
-        If linux_rdp_index > 0 Then
+        If linux_rdp_edit = True Then
             linux_rdp_index = linux_rdp_index + 1
         End If
         Me.Close()
