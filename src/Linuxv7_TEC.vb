@@ -77,7 +77,7 @@ Public Class Linuxv7_TEC
     End Sub
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         Cancled = True
-        If linux_tec_index > 0 Then
+        If linux_tec_edit = True Then
             linux_tec_index = linux_tec_index + 1
         End If
 
