@@ -67,7 +67,7 @@ Public Class Linuxv7_VDM
 #Region "Button2"
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         GlobalVar.Cancled = True
-        If GlobalVar.linux_vdm_index > 0 Then
+        If GlobalVar.linux_vdm_edit Then
             GlobalVar.linux_vdm_index += 1
         End If
         Me.Close()
