@@ -51,7 +51,7 @@ Public Class Linuxv7_VNC
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Cancled = True
-        If linux_vnc_index > 0 Then
+        If linux_vnc_edit = True Then
             linux_vnc_index = linux_vnc_index + 1
         End If
         Me.Close()
