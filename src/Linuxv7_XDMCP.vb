@@ -58,7 +58,7 @@ Public Class Linuxv7_XDMCP
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Cancled = True
-        If linux_xdmcp_index > 0 Then
+        If linux_xdmcp_edit Then
             linux_xdmcp_index += 1
         End If
         Me.Close()
