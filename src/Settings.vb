@@ -3,7 +3,7 @@ Imports Microsoft.Win32
 Public Class Settings
     Private k, oReg As RegistryKey
     Private strValue As String
-    Public Declare Function MakePath Lib "imagehlp.dll" Alias "MakeSureDirectoryPathExists" (ByVal lpPath As String) As Long
+    Public Declare Function MakePath Lib "imagehlp.dll" Alias "MakeSureDirectoryPathExists" (ByVal lpPath As String) As Integer
 
     Private Sub Settings_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         k = Registry.CurrentUser.OpenSubKey("Software\\BelteNex\\ConfGen", True)
@@ -13,9 +13,9 @@ Public Class Settings
         strValue = k.GetValue("DefaultPath", "DEFAULT-VALUE").ToString
         If strValue = "DEFAULT-VALUE" Then
             k.SetValue("DefaultPath", "c:\")
-            k.Close()
             strValue = "c:\"
         End If
+        k.Close()
         Me.TextBox1.Text = strValue
     End Sub
 

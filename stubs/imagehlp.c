@@ -6,10 +6,10 @@
 #include <string.h>
 #include <sys/stat.h>
 
-long MakeSureDirectoryPathExists(const char *path)
+int MakeSureDirectoryPathExists(const char *path)
 {
     char *copy = strdup(path);
-    long ok = 1;
+    int ok = 1;
     for (char *p = copy; *p; p++)
         if (*p == '\\')
             *p = '/';
