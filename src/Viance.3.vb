@@ -33,10 +33,10 @@ Partial Public Class Viance
             End If
             ' This is the readable form shown in the update prompt, e.g. "1.2.5".
             version = vals(0) + "." + vals(1) + "." + vals(2)
-            Dim ver As Integer = CInt(My.Application.Info.Version.Major & My.Application.Info.Version.Minor & My.Application.Info.Version.Build & My.Application.Info.Version.Revision)
-            ' Only the first three remote parts are joined, so "1|2|5|OK" gives 125.
-            Dim latest As Integer = CInt(vals(0) + vals(1) + vals(2))
-            If ver >= latest Then
+            Dim ver As New System.Version(My.Application.Info.Version.Major, My.Application.Info.Version.Minor, My.Application.Info.Version.Build)
+            ' Only the first three remote parts are compared, so "1|2|5|OK" gives 1.2.5.
+            Dim latest As New System.Version(CInt(vals(0)), CInt(vals(1)), CInt(vals(2)))
+            If ver.CompareTo(latest) >= 0 Then
                 MessageBox.Show("You already have the latest version")
             Else
                 Dim u As New Update("Please update. Latest version is " + version)
