@@ -8,8 +8,8 @@ Partial Public Class WTOS
         Dim testval As String
         Dim logging As Boolean = False
         Dim url As String = ""
-        Dim intlastinstal As Integer
-        Dim intlastserver As Integer
+        Dim lastinstal As System.Version
+        Dim lastserver As System.Version
         Dim strlastserver As String
 
         valuer = ReadHTMFile(url)
@@ -25,10 +25,10 @@ Partial Public Class WTOS
             End If
 
             strlastserver = vals(0) & "." & vals(1) & "." & vals(2)
-            intlastinstal = My.Application.Info.Version.Major & My.Application.Info.Version.Minor & My.Application.Info.Version.Build & My.Application.Info.Version.Revision
-            intlastserver = vals(0) + vals(1) + vals(2)
+            lastinstal = New System.Version(My.Application.Info.Version.Major, My.Application.Info.Version.Minor, My.Application.Info.Version.Build)
+            lastserver = New System.Version(CInt(vals(0)), CInt(vals(1)), CInt(vals(2)))
 
-            If intlastinstal >= intlastserver Then
+            If lastinstal >= lastserver Then
                 Select Case guilanguage
                     Case "en-US"
                         MessageBox.Show("You already have the latest version")
@@ -469,7 +469,7 @@ Partial Public Class WTOS
     Private Sub TextBox113_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox113.TextChanged
 
         If IsNumeric(TextBox113.Text) Then
-            If CInt(TextBox113.Text) > 0 And CInt(TextBox113.Text) < 65535 Then
+            If CInt(TextBox113.Text) > 0 And CInt(TextBox113.Text) <= 65535 Then
                 VdaPortRangeStart = TextBox113.Text
                 generalsessionsettings = True
             Else
@@ -485,7 +485,7 @@ Partial Public Class WTOS
         If TextBox113.Text = "" Then TextBox113.Text = "1"
 
         If IsNumeric(TextBox114.Text) Then
-            If CInt(TextBox114.Text) > 0 And CInt(TextBox114.Text) < 65535 Then
+            If CInt(TextBox114.Text) > 0 And CInt(TextBox114.Text) <= 65535 Then
                 VdaPortRangeEnd = TextBox114.Text
                 generalsessionsettings = True
             Else
