@@ -47,7 +47,7 @@ Partial Public Class WTOS
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         If ListView1.SelectedIndices.Count > 0 Then
-            Dim selectedIndex As Integer = ListView1.FocusedItem.Index
+            Dim selectedIndex As Integer = ListView1.SelectedIndices(0)
             ListView1.Items.RemoveAt(selectedIndex)
             ' Row i of ListView1 must match entry i of globalrdpArray. Removing both at the same
             ' index and lowering the counter keeps them in step.
@@ -114,6 +114,8 @@ Partial Public Class WTOS
 
     Private Sub MySQL_DB_Create_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MySQL_DB_Create.Click
         conn = New MySql.Data.MySqlClient.MySqlConnection
+        DBcreate = False
+        TBLcreate = False
         mysqlserver = TextBox63.Text
         mysqluser = TextBox65.Text
         ' An empty server falls back to localhost and an empty user falls back to root.
@@ -151,6 +153,7 @@ Partial Public Class WTOS
             command1.Connection.Close()
         Catch ex As Exception
             ' The message is shown, but the handler continues to the create step.
+            conn1.Close()
             MessageBox.Show("Error Deleting The Database: " & ex.Message)
         End Try
 
@@ -201,6 +204,7 @@ Partial Public Class WTOS
     End Sub
 
     Private Sub MySQL_User_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MySQL_User_Add.Click
+        USRcreate = False
         mysqlserver = TextBox63.Text
         mysqluser = TextBox65.Text
         If mysqlserver = "" Then
@@ -321,7 +325,7 @@ Partial Public Class WTOS
         Dim strp As String = NFuseDec.GetString(outputp)
         ' Decoding runs even for the sentinel text, but its result replaces DBUser only when a
         ' stored value exists. Otherwise the text box values set above are kept.
-        If DBUser_enc <> "DEFAULT-VALUE" Then
+        If DBUser_enc <> vbNullString And DBUser_enc <> "DEFAULT-VALUE" Then
             DBUser = Replace(strp, Chr(0), "")
         End If
 
@@ -498,6 +502,7 @@ Partial Public Class WTOS
             ' The count is shown only when the whole read succeeded.
             TextBox69.Text = CStr(device_index)
         Catch ex As Exception
+            myConnection.Close()
             MessageBox.Show("Error: " & ex.Message)
         End Try
 
@@ -540,6 +545,7 @@ Partial Public Class WTOS
         If DBPassword_enc <> "DEFAULT-VALUE" Then
             DBPassword = Replace(strp1, Chr(0), "")
         End If
+        mysqlserver = TextBox63.Text
         If mysqlserver = "" Then
             mysqlserver = "localhost"
         End If
@@ -572,6 +578,7 @@ Partial Public Class WTOS
                     ' close connection
                     command.Connection.Close()
                 Catch ex As Exception
+                    myConnection.Close()
                     MessageBox.Show("Error: " & ex.Message)
                 End Try
             Next
@@ -649,6 +656,7 @@ Partial Public Class WTOS
             DBPassword = Replace(strp1, Chr(0), "")
         End If
 
+        mysqlserver = TextBox63.Text
         If mysqlserver = "" Then
             mysqlserver = "localhost"
         End If
@@ -666,6 +674,7 @@ Partial Public Class WTOS
                 ' Create Command.
                 regcmd = New MySql.Data.MySqlClient.MySqlCommand("SELECT ini_parameter FROM parameter WHERE mac_address = @mac ", myConnection)
                 regcmd.Parameters.AddWithValue("@mac", selected)
+                db_wnos = ""
                 Try
                     ' open connection
                     myConnection.Open()
@@ -674,8 +683,8 @@ Partial Public Class WTOS
                     Dim myReader As MySql.Data.MySqlClient.MySqlDataReader = regcmd.ExecuteReader()
                     Dim moreData As Boolean = True
 
-                    ' If several rows match, the last one wins. If none match, db_wnos keeps
-                    ' whatever it held before.
+                    ' If several rows match, the last one wins. If none match, db_wnos stays
+                    ' empty.
                     While myReader.Read
                         db_wnos = myReader.GetString(0)
 
