@@ -25,6 +25,8 @@ Partial Public Class WTOS
         If DBUser_enc = Nothing Or DBUser_enc = "DEFAULT-VALUE" Then
             If TextBox64.Text = "" Then
                 MessageBox.Show("Please enter a DB Username")
+                ConfGen.Close()
+                Exit Sub
             Else
                 DBUser = TextBox64.Text
                 DBPassword = TextBox67.Text
@@ -75,7 +77,7 @@ Partial Public Class WTOS
         Dim dbconn As New MySqlConnection(dbconnstr)
 
         Dim selectcmd As MySqlCommand
-        Dim dbreader As MySqlDataReader
+        Dim dbreader As MySqlDataReader = Nothing
         Dim result As Boolean
 
         Dim db_mac As String
@@ -96,8 +98,13 @@ Partial Public Class WTOS
             dbreader = selectcmd.ExecuteReader()
             'Read the wnosini from the database
             result = True
-            ' With several matching rows the last one wins; with none, db_wnos keeps whatever an
-            ' earlier call left in it.
+            ' With several matching rows the last one wins; with none, nothing is opened.
+            If Not dbreader.HasRows Then
+                dbreader.Close()
+                dbconn.Close()
+                MessageBox.Show("No config found for " & db_mac)
+                Exit Sub
+            End If
             Do While dbreader.Read
                 db_wnos = dbreader.GetString(0)
             Loop
@@ -105,11 +112,11 @@ Partial Public Class WTOS
             dbreader.Close()
             dbconn.Close()
             conffile = FreeFile()
-            ' Append mode adds to any leftover temp file, so it is deleted after reading.
-            FileOpen(conffile, "c:\wnosini.tmp", OpenMode.Append, OpenAccess.Write, OpenShare.LockWrite)
+            ' Output mode replaces any leftover temp file, which is deleted after reading.
+            FileOpen(conffile, "c:\wnosini.tmp", OpenMode.Output, OpenAccess.Write, OpenShare.LockWrite)
 
             Print(conffile, db_wnos)
-            PrintLine(1)
+            PrintLine(conffile)
             FileClose(conffile)
 
             ' The flag is true only while this wnos_read call runs.
@@ -119,6 +126,8 @@ Partial Public Class WTOS
             My.Computer.FileSystem.DeleteFile("C:\wnosini.tmp")
             MessageBox.Show("Config of " & db_mac & " successfully opened in ConfGen")
         Catch myerror As Exception
+            If dbreader IsNot Nothing Then dbreader.Close()
+            dbconn.Close()
             MessageBox.Show("Error: " & myerror.Message)
         End Try
 
