@@ -137,6 +137,8 @@ Partial Public Class WTOS
                 admininputerror = True
                 TextBox54.Text = ""
                 adminusername_enc = ""
+                adminusername = TextBox52.Text
+                admininputerror = False
             End If
         Else
             adminusername = TextBox52.Text
@@ -158,6 +160,8 @@ Partial Public Class WTOS
                 admininputerror = True
                 TextBox55.Text = ""
                 adminpassword_enc = ""
+                adminpassword = TextBox53.Text
+                admininputerror = False
             End If
         Else
             adminpassword = TextBox53.Text
@@ -179,6 +183,8 @@ Partial Public Class WTOS
                 admininputerror = True
                 TextBox52.Text = ""
                 adminusername = ""
+                adminusername_enc = TextBox54.Text
+                admininputerror = False
             End If
         Else
             adminusername_enc = TextBox54.Text
@@ -200,6 +206,8 @@ Partial Public Class WTOS
                 admininputerror = True
                 TextBox53.Text = ""
                 adminpassword = ""
+                adminpassword_enc = TextBox55.Text
+                admininputerror = False
             End If
         Else
             adminpassword_enc = TextBox55.Text
@@ -456,6 +464,7 @@ Partial Public Class WTOS
         Dim dialogresult As DialogResult = ddchelp.ShowDialog()
         If dialogresult = Windows.Forms.DialogResult.OK Then
         End If
+        ddchelp.Dispose()
         ddchelp = Nothing
     End Sub
 
@@ -605,9 +614,9 @@ Partial Public Class WTOS
             enablerdpglobal = False
             Exit Sub
         End If
-        ' Anything outside 128–1024 falls back to 128. Example: 64 and 2048 both store 128. CDbl
-        ' raises InvalidCastException for non-numeric text such as "12a".
-        If CDbl(rdpmaxbmpcache) < 128 Or CDbl(rdpmaxbmpcache) > 1024 Then rdpmaxbmpcache = 128
+        ' Anything outside 128–1024 falls back to 128. Example: 64 and 2048 both store 128.
+        ' Non-numeric text such as "12a" also stores 128.
+        If Not IsNumeric(rdpmaxbmpcache) OrElse CDbl(rdpmaxbmpcache) < 128 Or CDbl(rdpmaxbmpcache) > 1024 Then rdpmaxbmpcache = 128
     End Sub
 
     Private Sub ComboBox68_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox68.SelectedIndexChanged
