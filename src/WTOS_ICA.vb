@@ -124,8 +124,8 @@ Public Class WTOS_ICA
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         GlobalVar.Cancled = True
-        ' Cancel raises the count again, but only while it is positive.
-        If GlobalVar.wtos_ica_index > 0 Then
+        ' Cancel raises the count again after an edit, undoing the decrement made on load.
+        If GlobalVar.wtos_ica_edit Then
             GlobalVar.wtos_ica_index += 1
         End If
         Me.Close()
