@@ -168,7 +168,7 @@ Public Class WTOS_RDP
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Cancled = True
-        If wtos_rdp_index > 0 Then
+        If wtos_rdp_edit = True Then
             wtos_rdp_index = wtos_rdp_index + 1
         End If
         Me.Close()
