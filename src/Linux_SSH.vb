@@ -61,7 +61,7 @@ Public Class Linux_SSH
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         GlobalVar.Cancled = True
-        If GlobalVar.linux_ssh_index > 0 Then
+        If GlobalVar.linux_ssh_edit = True Then
             GlobalVar.linux_ssh_index += 1
         End If
 

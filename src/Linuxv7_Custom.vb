@@ -53,7 +53,7 @@ Public Class Linuxv7_Custom
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Cancled = True
-        If linux_custom_index > 0 Then
+        If linux_custom_edit = True Then
             linux_custom_index = linux_custom_index + 1
         End If
         Me.Close()

@@ -61,7 +61,7 @@ Public Class Linuxv7_SSH
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Cancled = True
-        If linux_ssh_index > 0 Then
+        If linux_ssh_edit = True Then
             linux_ssh_index = linux_ssh_index + 1
         End If
         Me.Close()
