@@ -379,6 +379,7 @@ Public Class Linuxv7_ICA
         ' This is set whatever the dialog returns. The caller then clears the other field, which
         ' raises that field's TextChanged, and this flag stops a second dialog from opening.
         ica_app_host = True
+        testForm.Dispose()
         testForm = Nothing
 
     End Sub

@@ -228,6 +228,7 @@ Public Class WTOS_ICA
         ' Modal, so the handler waits here until the choice dialog is closed.
         dlg.ShowDialog()
         ica_app_host = True
+        dlg.Dispose()
         dlg = Nothing
     End Sub
 
