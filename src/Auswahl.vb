@@ -308,8 +308,8 @@ Public Class Auswahl
             End If
             ' The response needs at least three parts, or str(2) throws inside the worker.
             sVersion = str(0) & "." & str(1) & "." & str(2)
-            Dim thisversion As Integer = CType(My.Application.Info.Version.Major & My.Application.Info.Version.Minor & My.Application.Info.Version.Build & My.Application.Info.Version.Revision, Integer)
-            Dim newversion As Integer = CType(str(0) & str(1) & str(2), Integer)
+            Dim thisversion As New System.Version(My.Application.Info.Version.Major, My.Application.Info.Version.Minor, My.Application.Info.Version.Build)
+            Dim newversion As New System.Version(CInt(str(0)), CInt(str(1)), CInt(str(2)))
 
             If thisversion < newversion Then
                 ' The change list is the parts from index 3 up to the next-to-last. The last part,

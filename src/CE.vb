@@ -503,8 +503,8 @@ Public Class CE
         End If
         ' A reply holding "|" is split on "|" only, any other on ".".
         vals = http_result.Split(If(http_result.Contains("|"), "|", "."))
-        Dim version_now As Integer = My.Application.Info.Version.Major & My.Application.Info.Version.Minor & My.Application.Info.Version.Build & My.Application.Info.Version.Revision
-        Dim version_new As Integer = vals(0) & vals(1) & vals(2)
+        Dim version_now As New System.Version(My.Application.Info.Version.Major, My.Application.Info.Version.Minor, My.Application.Info.Version.Build)
+        Dim version_new As New System.Version(CInt(vals(0)), CInt(vals(1)), CInt(vals(2)))
         If version_now >= version_new Then
             MessageBox.Show("You already have the latest version")
         Else

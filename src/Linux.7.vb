@@ -30,10 +30,9 @@ Partial Public Class Linux
                 vals = ReadHTML.Split(".".ToCharArray())
             End If
             webvers = vals(0) & "." & vals(1) & "." & vals(2)
-            Dim inibuildnb As Integer = My.Application.Info.Version.Major & My.Application.Info.Version.Minor & My.Application.Info.Version.Build & My.Application.Info.Version.Revision
-            ' vals holds strings, so + joins them before the result becomes an Integer: 1|2|3
-            ' gives 123.
-            Dim webbuildnb As Integer = vals(0) + vals(1) + vals(2)
+            Dim inibuildnb As New System.Version(My.Application.Info.Version.Major, My.Application.Info.Version.Minor, My.Application.Info.Version.Build)
+            ' Only the first three parts are compared, part by part, so 1|2|3 gives 1.2.3.
+            Dim webbuildnb As New System.Version(CInt(vals(0)), CInt(vals(1)), CInt(vals(2)))
 
             If inibuildnb >= webbuildnb Then
                 MessageBox.Show("You already have the latest version")
