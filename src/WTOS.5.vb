@@ -306,11 +306,12 @@ Partial Public Class WTOS
         DBUser_enc = addmac.GetValue("DBUser", "DEFAULT-VALUE").ToString()
         DBPassword_enc = addmac.GetValue("DBPassword", "DEFAULT-VALUE").ToString()
         ' In VB an empty string compares equal to vbNullString, so an empty stored value also
-        ' falls back to the text boxes. After the message the handler still carries on with
-        ' whatever DBUser and DBPassword already hold.
+        ' falls back to the text boxes. With both empty the handler stops after the message.
         If DBUser_enc = vbNullString Or DBUser_enc = "DEFAULT-VALUE" Then
             If TextBox64.Text = "" Then
                 MessageBox.Show("Please enter a DB Username")
+                addmac.Close()
+                Exit Sub
             Else
                 DBUser = TextBox64.Text
                 DBPassword = TextBox67.Text
@@ -437,6 +438,8 @@ Partial Public Class WTOS
         If DBUser_enc = vbNullString Or DBUser_enc = "DEFAULT-VALUE" Then
             If TextBox64.Text = "" Then
                 MessageBox.Show("Please enter a DB Username")
+                addmac.Close()
+                Exit Sub
             Else
                 DBUser = TextBox64.Text
                 DBPassword = TextBox67.Text
@@ -449,7 +452,7 @@ Partial Public Class WTOS
         Dim outputp(133) As Byte
         NFuseDecode(decoded_password, decoded_password.Length, outputp)
         Dim strp As String = NFuseDec.GetString(outputp)
-        If DBUser_enc <> "DEFAULT-VALUE" Then
+        If DBUser_enc <> vbNullString And DBUser_enc <> "DEFAULT-VALUE" Then
             DBUser = Replace(strp, Chr(0), "")
         End If
 
@@ -520,6 +523,8 @@ Partial Public Class WTOS
         If DBUser_enc = vbNullString Or DBUser_enc = "DEFAULT-VALUE" Then
             If TextBox64.Text = "" Then
                 MessageBox.Show("Please enter a DB Username")
+                addmac.Close()
+                Exit Sub
             Else
                 DBUser = TextBox64.Text
                 DBPassword = TextBox67.Text
@@ -532,7 +537,7 @@ Partial Public Class WTOS
         Dim outputp(133) As Byte
         NFuseDecode(decoded_password, decoded_password.Length, outputp)
         Dim strp As String = NFuseDec.GetString(outputp)
-        If DBUser_enc <> "DEFAULT-VALUE" Then
+        If DBUser_enc <> vbNullString And DBUser_enc <> "DEFAULT-VALUE" Then
             DBUser = Replace(strp, Chr(0), "")
         End If
 
@@ -630,6 +635,8 @@ Partial Public Class WTOS
         If DBUser_enc = vbNullString Or DBUser_enc = "DEFAULT-VALUE" Then
             If TextBox64.Text = "" Then
                 MessageBox.Show("Please enter a DB Username")
+                addmac.Close()
+                Exit Sub
             Else
                 DBUser = TextBox64.Text
                 DBPassword = TextBox67.Text
@@ -642,7 +649,7 @@ Partial Public Class WTOS
         Dim outputp(133) As Byte
         NFuseDecode(decoded_password, decoded_password.Length, outputp)
         Dim strp As String = NFuseDec.GetString(outputp)
-        If DBUser_enc <> "DEFAULT-VALUE" Then
+        If DBUser_enc <> vbNullString And DBUser_enc <> "DEFAULT-VALUE" Then
             DBUser = Replace(strp, Chr(0), "")
         End If
 

@@ -18,8 +18,8 @@ Partial Public Class WTOS
         If ConfGen Is Nothing Then
             ConfGen = Registry.LocalMachine.CreateSubKey("Software\\BelteNex\\ConfGen")
         End If
-        ' "DEFAULT-VALUE" marks a missing registry entry; only then are the credentials taken from
-        ' TextBox64 and TextBox67.
+        ' "DEFAULT-VALUE" marks a missing registry entry; only then, or with an empty one, are the
+        ' credentials taken from TextBox64 and TextBox67.
         DBUser_enc = ConfGen.GetValue("DBUser", "DEFAULT-VALUE").ToString
         DBPassword_enc = ConfGen.GetValue("DBPassword", "DEFAULT-VALUE").ToString
         If DBUser_enc = Nothing Or DBUser_enc = "DEFAULT-VALUE" Then
@@ -53,7 +53,7 @@ Partial Public Class WTOS
         DBToDecode = userencoding.GetString(encDBUser)
         ' Decoding runs either way, but its result only replaces DBUser when the registry held a
         ' value.
-        If DBUser_enc <> "DEFAULT-VALUE" Then
+        If DBUser_enc <> Nothing And DBUser_enc <> "DEFAULT-VALUE" Then
             DBUser = Replace(DBToDecode, Chr(0), "")
         End If
 
