@@ -618,6 +618,7 @@ Partial Public Class WTOS
             myConnection.Close()
             TextBox69.Text = CStr(device_index)
         Catch ex As Exception
+            myConnection.Close()
             MessageBox.Show("Error: " & ex.Message)
         End Try
 
@@ -700,6 +701,7 @@ Partial Public Class WTOS
                     myReader.Close()
                     myConnection.Close()
                 Catch ex As Exception
+                    myConnection.Close()
                     MessageBox.Show("Error: " & ex.Message)
                 End Try
 
