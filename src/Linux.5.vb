@@ -717,7 +717,7 @@ Partial Public Class Linux
         If ListView1.SelectedIndices.Count > 0 Then
 
             linux_ica_edit = True
-            linux_ica_idx = ListView1.FocusedItem.Index
+            linux_ica_idx = ListView1.SelectedIndices(0)
 
             Dim dlg As New Linux_ICA()
             Dim result = dlg.ShowDialog()
@@ -773,9 +773,8 @@ Partial Public Class Linux
 
         If ListView1.SelectedIndices.Count > 0 Then
             Dim index As Integer
-            ' The row removed is the focused item, not necessarily the selected one. The selection
-            ' check only guards that something is selected.
-            index = ListView1.FocusedItem.Index
+            ' With several rows selected, the first one is removed.
+            index = ListView1.SelectedIndices(0)
             ListView1.Items.RemoveAt(index)
             ' The same index is removed from the array, so the list rows and the array entries
             ' must stay in the same order. Any reordering of either one would remove the wrong
@@ -813,7 +812,7 @@ Partial Public Class Linux
 
         If ListView2.SelectedIndices.Count > 0 Then
             Dim index As Integer
-            index = ListView2.FocusedItem.Index
+            index = ListView2.SelectedIndices(0)
             ListView2.Items.RemoveAt(index)
             globallrdpArray.RemoveAt(index)
             linux_rdp_index -= 1
@@ -847,7 +846,7 @@ Partial Public Class Linux
 
         If ListView3.SelectedIndices.Count > 0 Then
             Dim index As Integer
-            index = ListView3.FocusedItem.Index
+            index = ListView3.SelectedIndices(0)
             ListView3.Items.RemoveAt(index)
             globallfireArray.RemoveAt(index)
             linux_firefox_index -= 1
@@ -881,7 +880,7 @@ Partial Public Class Linux
 
         If ListView4.SelectedIndices.Count > 0 Then
             Dim index As Integer
-            index = ListView4.FocusedItem.Index
+            index = ListView4.SelectedIndices(0)
             ListView4.Items.RemoveAt(index)
             globalltecArray.RemoveAt(index)
             linux_tec_index -= 1
@@ -915,7 +914,7 @@ Partial Public Class Linux
 
         If ListView5.SelectedIndices.Count > 0 Then
             Dim index As Integer
-            index = ListView5.FocusedItem.Index
+            index = ListView5.SelectedIndices(0)
             ListView5.Items.RemoveAt(index)
             globallsshArray.RemoveAt(index)
             linux_ssh_index -= 1
@@ -949,7 +948,7 @@ Partial Public Class Linux
 
         If ListView6.SelectedIndices.Count > 0 Then
             Dim index As Integer
-            index = ListView6.FocusedItem.Index
+            index = ListView6.SelectedIndices(0)
             ListView6.Items.RemoveAt(index)
             globallxdmcpArray.RemoveAt(index)
             linux_xdmcp_index -= 1
@@ -983,7 +982,7 @@ Partial Public Class Linux
 
         If ListView7.SelectedIndices.Count > 0 Then
             Dim index As Integer
-            index = ListView7.FocusedItem.Index
+            index = ListView7.SelectedIndices(0)
             ListView7.Items.RemoveAt(index)
             globallvncArray.RemoveAt(index)
             linux_vnc_index -= 1

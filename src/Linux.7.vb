@@ -337,13 +337,14 @@ Partial Public Class Linux
     '*******************************Session lists: Edit*******************************************
     ''' <summary>
     ''' Each Edit follows Edit_Linux_ICA_Click_1: nothing happens without a selected row; the
-    ''' dialog opens in edit mode on the focused row, and unless it was cancelled the edited row
-    ''' takes the old row's place, so row i and entry i of the array stay the same session.
+    ''' dialog opens in edit mode on the first selected row, and unless it was cancelled the
+    ''' edited row takes the old row's place, so row i and entry i of the array stay the same
+    ''' session.
     ''' </summary>
     Private Sub Edit_Linux_RDP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Edit_Linux_RDP.Click
         If ListView2.SelectedIndices.Count > 0 Then
             linux_rdp_edit = True
-            linux_rdp_idx = ListView2.FocusedItem.Index
+            linux_rdp_idx = ListView2.SelectedIndices(0)
 
             Dim dlg As New Linux_RDP()
             dlg.ShowDialog()
@@ -362,7 +363,7 @@ Partial Public Class Linux
     Private Sub Edit_Linux_Firefox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Edit_Linux_Firefox.Click
         If ListView3.SelectedIndices.Count > 0 Then
             linux_firefox_edit = True
-            linux_firefox_idx = ListView3.FocusedItem.Index
+            linux_firefox_idx = ListView3.SelectedIndices(0)
 
             Dim dlg As New Linux_Firefox()
             dlg.ShowDialog()
@@ -381,7 +382,7 @@ Partial Public Class Linux
     Private Sub Edit_Linux_TEC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Edit_Linux_TEC.Click
         If ListView4.SelectedIndices.Count > 0 Then
             linux_tec_edit = True
-            linux_tec_idx = ListView4.FocusedItem.Index
+            linux_tec_idx = ListView4.SelectedIndices(0)
 
             Dim dlg As New Linux_TEC()
             dlg.ShowDialog()
@@ -400,7 +401,7 @@ Partial Public Class Linux
     Private Sub Edit_Linux_SSH_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Edit_Linux_SSH.Click
         If ListView5.SelectedIndices.Count > 0 Then
             linux_ssh_edit = True
-            linux_ssh_idx = ListView5.FocusedItem.Index
+            linux_ssh_idx = ListView5.SelectedIndices(0)
 
             Dim dlg As New Linux_SSH()
             dlg.ShowDialog()
@@ -419,7 +420,7 @@ Partial Public Class Linux
     Private Sub Edit_Linux_XDMCP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Edit_Linux_XDMCP.Click
         If ListView6.SelectedIndices.Count > 0 Then
             linux_xdmcp_edit = True
-            linux_xdmcp_idx = ListView6.FocusedItem.Index
+            linux_xdmcp_idx = ListView6.SelectedIndices(0)
 
             Dim dlg As New Linux_XDMCP()
             dlg.ShowDialog()
@@ -438,7 +439,7 @@ Partial Public Class Linux
     Private Sub Edit_Linux_VNC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Edit_Linux_VNC.Click
         If ListView7.SelectedIndices.Count > 0 Then
             linux_vnc_edit = True
-            linux_vnc_idx = ListView7.FocusedItem.Index
+            linux_vnc_idx = ListView7.SelectedIndices(0)
 
             Dim dlg As New Linux_VNC()
             dlg.ShowDialog()
@@ -462,7 +463,7 @@ Partial Public Class Linux
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If ListView8.SelectedIndices.Count > 0 Then
             linux_nx_edit = True
-            linux_nx_idx = ListView8.FocusedItem.Index
+            linux_nx_idx = ListView8.SelectedIndices(0)
 
             Dim dlg As New Linux_NX()
             dlg.ShowDialog()
@@ -481,7 +482,7 @@ Partial Public Class Linux
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If ListView8.SelectedIndices.Count > 0 Then
             Dim index As Integer
-            index = ListView8.FocusedItem.Index
+            index = ListView8.SelectedIndices(0)
             ListView8.Items.RemoveAt(index)
             globallnxArray.RemoveAt(index)
             linux_nx_index -= 1

@@ -241,7 +241,7 @@ Partial Public Class Linuxv7
             ' dialog learns which entry to edit. The flag is cleared again after the dialog
             ' closes.
             linux_vnc_edit = True
-            linux_vnc_idx = ListView7.FocusedItem.Index
+            linux_vnc_idx = ListView7.SelectedIndices(0)
 
             Dim VNCForm As New Linuxv7_VNC
 
@@ -265,7 +265,7 @@ Partial Public Class Linuxv7
     Private Sub RemoveVNC_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RemoveVNC.Click
         If ListView7.SelectedIndices.Count > 0 Then
             Dim myidx As Integer
-            myidx = ListView7.FocusedItem.Index
+            myidx = ListView7.SelectedIndices(0)
 
             ' The list view row and the globalv7vncArray entry are removed at the same index,
             ' which only matches while both hold their entries in the same order. linux_vnc_index
@@ -299,7 +299,7 @@ Partial Public Class Linuxv7
     Private Sub Edit_Linux_XDMCP_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Edit_Linux_XDMCP.Click
         If ListView6.SelectedIndices.Count > 0 Then
             linux_xdmcp_edit = True
-            linux_xdmcp_idx = ListView6.FocusedItem.Index
+            linux_xdmcp_idx = ListView6.SelectedIndices(0)
 
             Dim XDMCPForm As New Linuxv7_XDMCP
 
@@ -322,7 +322,7 @@ Partial Public Class Linuxv7
     Private Sub RemoveXDMCP_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RemoveXDMCP.Click
         If ListView6.SelectedIndices.Count > 0 Then
             Dim myidx As Integer
-            myidx = ListView6.FocusedItem.Index
+            myidx = ListView6.SelectedIndices(0)
 
             ' Same pairing as in RemoveVNC_Click: the list view row and the globalv7xdmcpArray
             ' entry share an index.
@@ -356,7 +356,7 @@ Partial Public Class Linuxv7
         If ListView8.SelectedIndices.Count > 0 Then
 
             linux_vdm_edit = True
-            linux_vdm_idx = ListView8.FocusedItem.Index
+            linux_vdm_idx = ListView8.SelectedIndices(0)
 
             Dim VDMForm As New Linuxv7_VDM
 
@@ -378,7 +378,7 @@ Partial Public Class Linuxv7
     Private Sub RemoveVDM_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RemoveVDM.Click
         If ListView8.SelectedIndices.Count > 0 Then
             Dim myidx As Integer
-            myidx = Me.ListView8.FocusedItem.Index
+            myidx = Me.ListView8.SelectedIndices(0)
 
             ' Same pairing as in RemoveVNC_Click, with globalv7vdmArray.
             Me.ListView8.Items.RemoveAt(myidx)
@@ -394,7 +394,7 @@ Partial Public Class Linuxv7
     Private Sub EditCustom_Click(ByVal sender As Object, ByVal e As EventArgs) Handles EditCustom.Click
         If ListView9.SelectedIndices.Count > 0 Then
             linux_custom_edit = True
-            linux_custom_idx = ListView9.FocusedItem.Index
+            linux_custom_idx = ListView9.SelectedIndices(0)
 
             Dim CustomForm As New Linuxv7_Custom
 
@@ -416,7 +416,7 @@ Partial Public Class Linuxv7
     Private Sub RemoveCustom_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RemoveCustom.Click
         If ListView9.SelectedIndices.Count > 0 Then
             Dim myidx As Integer
-            myidx = ListView9.FocusedItem.Index
+            myidx = ListView9.SelectedIndices(0)
 
             ' Same pairing as in RemoveVNC_Click, with globalv7customArray.
             Me.ListView9.Items.RemoveAt(myidx)

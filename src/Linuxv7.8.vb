@@ -452,7 +452,7 @@ Partial Public Class Linuxv7
     Private Sub Edit_Linux_ICA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Edit_Linux_ICA.Click
         If ListView1.SelectedIndices.Count > 0 Then
             linux_ica_edit = True
-            linux_ica_idx = ListView1.FocusedItem.Index
+            linux_ica_idx = ListView1.SelectedIndices(0)
             Dim ICAForm As New Linuxv7_ICA
             ICAForm.ShowDialog()
             If Cancled = False Then
@@ -467,7 +467,7 @@ Partial Public Class Linuxv7
 
     Private Sub Remove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Remove.Click
         If ListView1.SelectedIndices.Count > 0 Then
-            Dim myidx As Integer = ListView1.FocusedItem.Index
+            Dim myidx As Integer = ListView1.SelectedIndices(0)
             ListView1.Items.RemoveAt(myidx)
             globalv7icaArray.RemoveAt(myidx)
             linux_ica_index -= 1
@@ -487,7 +487,7 @@ Partial Public Class Linuxv7
     Private Sub Edit_Linux_RDP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Edit_Linux_RDP.Click
         If ListView2.SelectedIndices.Count > 0 Then
             linux_rdp_edit = True
-            linux_rdp_idx = ListView2.FocusedItem.Index
+            linux_rdp_idx = ListView2.SelectedIndices(0)
             Dim RDPForm As New Linuxv7_RDP
             RDPForm.ShowDialog()
             If Cancled = False Then
@@ -502,7 +502,7 @@ Partial Public Class Linuxv7
 
     Private Sub RemoveRDP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveRDP.Click
         If ListView2.SelectedIndices.Count > 0 Then
-            Dim myidx As Integer = ListView2.FocusedItem.Index
+            Dim myidx As Integer = ListView2.SelectedIndices(0)
             ListView2.Items.RemoveAt(myidx)
             globalv7rdpArray.RemoveAt(myidx)
             linux_rdp_index -= 1
@@ -522,7 +522,7 @@ Partial Public Class Linuxv7
     Private Sub Edit_Linux_Firefox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Edit_Linux_Firefox.Click
         If ListView3.SelectedIndices.Count > 0 Then
             linux_firefox_edit = True
-            linux_firefox_idx = ListView3.FocusedItem.Index
+            linux_firefox_idx = ListView3.SelectedIndices(0)
             Dim FirefoxForm As New Linuxv7_Firefox
             FirefoxForm.ShowDialog()
             If Cancled = False Then
@@ -537,7 +537,7 @@ Partial Public Class Linuxv7
 
     Private Sub RemoveFF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveFF.Click
         If ListView3.SelectedIndices.Count > 0 Then
-            Dim myidx As Integer = ListView3.FocusedItem.Index
+            Dim myidx As Integer = ListView3.SelectedIndices(0)
             ListView3.Items.RemoveAt(myidx)
             globalv7fireArray.RemoveAt(myidx)
             linux_firefox_index -= 1
@@ -557,7 +557,7 @@ Partial Public Class Linuxv7
     Private Sub Edit_Linux_TEC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Edit_Linux_TEC.Click
         If ListView4.SelectedIndices.Count > 0 Then
             linux_tec_edit = True
-            linux_tec_idx = ListView4.FocusedItem.Index
+            linux_tec_idx = ListView4.SelectedIndices(0)
             Dim TECForm As New Linuxv7_TEC
             TECForm.ShowDialog()
             If Cancled = False Then
@@ -572,7 +572,7 @@ Partial Public Class Linuxv7
 
     Private Sub RemoveTEC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveTEC.Click
         If ListView4.SelectedIndices.Count > 0 Then
-            Dim myidx As Integer = ListView4.FocusedItem.Index
+            Dim myidx As Integer = ListView4.SelectedIndices(0)
             ListView4.Items.RemoveAt(myidx)
             globalv7tecArray.RemoveAt(myidx)
             linux_tec_index -= 1
@@ -592,7 +592,7 @@ Partial Public Class Linuxv7
     Private Sub Edit_Linux_SSH_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Edit_Linux_SSH.Click
         If ListView5.SelectedIndices.Count > 0 Then
             linux_ssh_edit = True
-            linux_ssh_idx = ListView5.FocusedItem.Index
+            linux_ssh_idx = ListView5.SelectedIndices(0)
             Dim SSHForm As New Linuxv7_SSH
             SSHForm.ShowDialog()
             If Cancled = False Then
@@ -607,7 +607,7 @@ Partial Public Class Linuxv7
 
     Private Sub RemoveSSH_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveSSH.Click
         If ListView5.SelectedIndices.Count > 0 Then
-            Dim myidx As Integer = ListView5.FocusedItem.Index
+            Dim myidx As Integer = ListView5.SelectedIndices(0)
             ListView5.Items.RemoveAt(myidx)
             globalv7sshArray.RemoveAt(myidx)
             linux_ssh_index -= 1

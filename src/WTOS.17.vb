@@ -16,7 +16,7 @@ Partial Public Class WTOS
     Private Sub Edit_WTOS_ICA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Edit_WTOS_ICA.Click
         If ListView2.SelectedIndices.Count > 0 Then
             GlobalVar.wtos_ica_edit = True
-            GlobalVar.wtos_ica_idx = ListView2.FocusedItem.Index
+            GlobalVar.wtos_ica_idx = ListView2.SelectedIndices(0)
 
             Dim Dialog As New WTOS_ICA
             Dialog.ShowDialog()
@@ -39,7 +39,7 @@ Partial Public Class WTOS
     Private Sub Edit_WTOS_RDP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Edit_WTOS_RDP.Click
         If ListView1.SelectedIndices.Count > 0 Then
             GlobalVar.wtos_rdp_edit = True
-            GlobalVar.wtos_rdp_idx = ListView1.FocusedItem.Index
+            GlobalVar.wtos_rdp_idx = ListView1.SelectedIndices(0)
 
             Dim Dialog As New WTOS_RDP
             Dialog.ShowDialog()

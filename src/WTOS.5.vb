@@ -76,7 +76,7 @@ Partial Public Class WTOS
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         If ListView2.SelectedIndices.Count > 0 Then
-            Dim selectedIndex As Integer = ListView2.FocusedItem.Index
+            Dim selectedIndex As Integer = ListView2.SelectedIndices(0)
             ListView2.Items.RemoveAt(selectedIndex)
             ' Row i of ListView2 must match entry i of globalicaArray, and the counter must follow
             ' the count.

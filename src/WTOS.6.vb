@@ -85,9 +85,9 @@ Partial Public Class WTOS
         If ListView3.SelectedIndices.Count <= 0 Then
             Exit Sub
         End If
-        ' With several rows selected, only the focused row is opened, using its text exactly as
+        ' With several rows selected, only the first one is opened, using its text exactly as
         ' listed.
-        db_mac = ListView3.FocusedItem.Text
+        db_mac = ListView3.SelectedItems(0).Text
         selectcmd = New MySqlCommand("SELECT ini_parameter FROM parameter WHERE mac_address = @mac", dbconn)
         selectcmd.Parameters.AddWithValue("@mac", db_mac)
         Dim conffile As Integer
@@ -140,7 +140,7 @@ Partial Public Class WTOS
         Dim strItem As String
         Dim i As Integer
         If ListView3.SelectedIndices.Count > 0 Then
-            ' Unlike editing, every selected row is woken, not just the focused one.
+            ' Unlike editing, every selected row is woken, not just the first one.
             For i = 0 To (ListView3.SelectedItems.Count - 1)
                 strItem = ListView3.SelectedItems(i).Text
                 ' "00:11:22:33:44:55" is passed as "001122334455".
