@@ -80,6 +80,15 @@ Public Class StartTests
             Assert.Contains("Fix A", notice.RichTextBox1.Text)
             notice.Close()
         End Using
+        ' Compared part by part, 1.0.0 is newer than this program's 0.9.0.1 too.
+        VersionServer.Serve("1|0|0|Fix B|OK")
+        showsplash = True
+        Using start As New Auswahl()
+            start.Show()
+            Dim notice As Update = Application.OpenForms.OfType(Of Update)().Single()
+            Assert.Contains("1.0.0", notice.RichTextBox1.Text)
+            notice.Close()
+        End Using
     End Sub
 
     <Fact>

@@ -58,9 +58,16 @@ Public Class WTOSDatabaseTests
         Next
     End Sub
 
+    ''' <summary>Also on a first run, where there is no database to drop yet.</summary>
     <Fact>
     Public Sub CreateDatabaseMakesAnEmptyDeviceTable()
-        Ready()
+        Dim f As WTOS = Ready()
+        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM wyseini.parameter"))
+        Sql("DROP DATABASE wyseini")
+        f.TabControl4.SelectedTab = f.Allgemein
+        Dim said As List(Of String) = Messages(2, f.MySQL_DB_Create)
+        Assert.StartsWith("Error Deleting The Database: ", said(0))
+        Assert.Equal("Database and Table successfully created", said(1))
         Assert.Equal(0L, Sql("SELECT COUNT(*) FROM wyseini.parameter"))
     End Sub
 

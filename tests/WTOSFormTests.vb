@@ -116,7 +116,8 @@ Public Class WTOSFormTests
     ''' <summary>
     ''' Two ICA sessions added (the second with an encoded user name), the second edited (its
     ''' dialog shows the user name decoded, a cancelled edit leaves it encoded), the first removed:
-    ''' row i of the list and entry i of the array stay the same session.
+    ''' row i of the list and entry i of the array stay the same session. A cancelled add numbers
+    ''' nothing.
     ''' </summary>
     <Fact>
     Public Sub IcaSessionsAddEditRemoveKeepListAndArrayInStep()
@@ -163,6 +164,13 @@ Public Class WTOSFormTests
         Assert.Equal(1, GlobalVar.globalicaArray.Count)
         Assert.Equal("Mail 2", f.ListView2.Items(0).SubItems(1).Text)
         Assert.Equal("Mailer", CType(GlobalVar.globalicaArray(0), GlobalVar.ica).application)
+
+        Modal.Expect(Of WTOS_ICA)(Sub(d) d.Button1.PerformClick())
+        f.Button9.PerformClick()
+        AnswerIca(Sub(d) d.icahost.Text = "xa2")
+        f.Button9.PerformClick()
+        Assert.Equal("2.", f.ListView2.Items(1).Text)
+        Assert.Equal("New2", f.ListView2.Items(1).SubItems(1).Text)
         f.Close()
     End Sub
 
@@ -202,7 +210,7 @@ Public Class WTOSFormTests
     ''' <summary>
     ''' An RDP session added with an encoded password, a second added and edited in its dialog
     ''' (which shows the password decoded), a cancelled edit changing nothing, not even the encoded
-    ''' password, the first removed.
+    ''' password, the first removed while the second has the focus.
     ''' </summary>
     <Fact>
     Public Sub RdpSessionsAddEditRemoveKeepListAndArrayInStep()
@@ -246,6 +254,8 @@ Public Class WTOSFormTests
         Assert.Equal(Encoded("secret"), CType(GlobalVar.globalrdpArray(0), GlobalVar.rdp).password)
 
         ClickRow(f.ListView1, 0)
+        ' A ctrl-click that selects the second row and one that unselects it leave it focused.
+        f.ListView1.Items(1).Focused = True
         f.Button5.PerformClick()
         Assert.Equal(1, f.ListView1.Items.Count)
         Assert.Equal("Backup", f.ListView1.Items(0).SubItems(1).Text)
