@@ -308,7 +308,7 @@ Public Class Auswahl
             End If
             ' The response needs at least three parts, or str(2) throws inside the worker.
             sVersion = str(0) & "." & str(1) & "." & str(2)
-            Dim thisversion As New System.Version(My.Application.Info.Version.Major, My.Application.Info.Version.Minor, My.Application.Info.Version.Build)
+            Dim thisversion As System.Version = My.Application.Info.Version
             Dim newversion As New System.Version(CInt(str(0)), CInt(str(1)), CInt(str(2)))
 
             If thisversion < newversion Then

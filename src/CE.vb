@@ -503,7 +503,7 @@ Public Class CE
         End If
         ' A reply holding "|" is split on "|" only, any other on ".".
         vals = http_result.Split(If(http_result.Contains("|"), "|", "."))
-        Dim version_now As New System.Version(My.Application.Info.Version.Major, My.Application.Info.Version.Minor, My.Application.Info.Version.Build)
+        Dim version_now As System.Version = My.Application.Info.Version
         Dim version_new As New System.Version(CInt(vals(0)), CInt(vals(1)), CInt(vals(2)))
         If version_now >= version_new Then
             MessageBox.Show("You already have the latest version")

@@ -30,7 +30,7 @@ Partial Public Class Linux
                 vals = ReadHTML.Split(".".ToCharArray())
             End If
             webvers = vals(0) & "." & vals(1) & "." & vals(2)
-            Dim inibuildnb As New System.Version(My.Application.Info.Version.Major, My.Application.Info.Version.Minor, My.Application.Info.Version.Build)
+            Dim inibuildnb As System.Version = My.Application.Info.Version
             ' Only the first three parts are compared, part by part, so 1|2|3 gives 1.2.3.
             Dim webbuildnb As New System.Version(CInt(vals(0)), CInt(vals(1)), CInt(vals(2)))
 

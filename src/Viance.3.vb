@@ -33,7 +33,7 @@ Partial Public Class Viance
             End If
             ' This is the readable form shown in the update prompt, e.g. "1.2.5".
             version = vals(0) + "." + vals(1) + "." + vals(2)
-            Dim ver As New System.Version(My.Application.Info.Version.Major, My.Application.Info.Version.Minor, My.Application.Info.Version.Build)
+            Dim ver As System.Version = My.Application.Info.Version
             ' Only the first three remote parts are compared, so "1|2|5|OK" gives 1.2.5.
             Dim latest As New System.Version(CInt(vals(0)), CInt(vals(1)), CInt(vals(2)))
             If ver.CompareTo(latest) >= 0 Then

@@ -25,7 +25,7 @@ Partial Public Class WTOS
             End If
 
             strlastserver = vals(0) & "." & vals(1) & "." & vals(2)
-            lastinstal = New System.Version(My.Application.Info.Version.Major, My.Application.Info.Version.Minor, My.Application.Info.Version.Build)
+            lastinstal = My.Application.Info.Version
             lastserver = New System.Version(CInt(vals(0)), CInt(vals(1)), CInt(vals(2)))
 
             If lastinstal >= lastserver Then
