@@ -49,6 +49,8 @@ Partial Public Class Linux
 
             'reading file line by line and veryfiing if keyword is getting matched
             Do Until line Is Nothing
+                ' Set by a session block below, which leaves the line after it in line.
+                schleife_verlassen = False
 
                 ' Comment markers are tested on the raw line before lowercasing or trimming. A
                 ' line with spaces before its ";" or "#" is parsed as a setting.
@@ -1072,10 +1074,10 @@ Partial Public Class Linux
                                     ' bootorder is read one character per boot slot from its first
                                     ' three characters: "uhp" selects USB, Hard Disk, PXE-LAN.
                                     ' Letters other than h, u, p and n leave that slot's combo box
-                                    ' unchanged. Fewer than three characters make Substring throw.
-                                    Value1 = value.Substring(0, 1)
-                                    Value2 = value.Substring(1, 1)
-                                    Value3 = value.Substring(2, 1)
+                                    ' unchanged, and so do slots that a shorter value does not reach.
+                                    Value1 = Mid(value, 1, 1)
+                                    Value2 = Mid(value, 2, 1)
+                                    Value3 = Mid(value, 3, 1)
                                     Select Case Value1
                                         Case "h"
                                             ComboBox153.Text = "Hard Disk"
@@ -3298,13 +3300,11 @@ Partial Public Class Linux
                 End If
 
                 ' Reads the next line for the outer loop. After a "connect=... \" block has run,
-                ' line already holds the line that came after the block, so this read moves past
-                ' that line. The only code that saw it was the connect tests further down this
-                ' chain, which run in the order ICA, RDP, browser, terminal emulation, SSH, XDMCP,
-                ' VNC, NX. So if a block is followed directly by a block of a later type in that
-                ' order, the second block is parsed in the same pass. A settings line, or a block
-                ' of an earlier type, in that position is read past without being parsed.
-                line = sr.ReadLine()
+                ' line already holds the line that came after the block. The connect tests further
+                ' down this chain, in the order ICA, RDP, browser, terminal emulation, SSH, XDMCP,
+                ' VNC, NX, have seen it and may have parsed a block of a later type there already.
+                ' Whatever line it holds now is parsed in the next pass.
+                If Not schleife_verlassen Then line = sr.ReadLine()
             Loop
             sr.Close()
 

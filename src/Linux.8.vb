@@ -8,9 +8,9 @@ Partial Public Class Linux
     ''' serial port, screen saver, time zone, wireless, hotkeys, authentication). The sessions
     ''' follow in the reader's order ICA, RDP, browser, terminal emulation, SSH, XDMCP, VNC, NX:
     ''' each a block "Connect=&lt;type&gt; \" with one unindented "Key=value \" line a setting, the
-    ''' last without the backslash, and an empty line after it, because the reader drops the line
-    ''' it has read ahead after a block. Everything goes into a working file in TEMP (or TMP, or
-    ''' c:), which is copied into filepath unless displayconf asks only for the working file.
+    ''' last without the backslash, and an empty line after it. Everything goes into a working file
+    ''' in TEMP (or TMP, or c:), which is copied into filepath unless displayconf asks only for the
+    ''' working file.
     ''' </summary>
     Private Sub generate()
         Dim filenumber As Integer

@@ -7,9 +7,9 @@ Partial Public Class Linuxv7
     ''' alone on its line, or several space-separated pairs on one line where the reader takes them
     ''' so (serial port, printers, wireless, screen saver). Each session is a block that starts
     ''' with Connect=&lt;type&gt; \, has one Key=value \ line a setting and ends with a line without
-    ''' the backslash; an empty line follows every block, because the reader drops the line it read
-    ''' ahead after a block. Everything goes into a working file in TEMP (or TMP, or c:), which is
-    ''' copied into filepath unless displayconf asks only for the working file.
+    ''' the backslash; an empty line follows every block. Everything goes into a working file in
+    ''' TEMP (or TMP, or c:), which is copied into filepath unless displayconf asks only for the
+    ''' working file.
     ''' </summary>
     Private Sub generate()
         version = My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & ".0" & My.Application.Info.Version.Revision

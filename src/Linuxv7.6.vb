@@ -34,9 +34,11 @@ Partial Public Class Linuxv7
             Dim line() As String
             Dim value As String = ""
             ' The connect blocks below also read from objReader. Lines they consume are never seen
-            ' by this loop's own ReadLine.
+            ' by this loop's own ReadLine. The line after a block, which they read ahead, is left
+            ' in line_in_file, and schleife_verlassen tells the loop to parse it next.
             line_in_file = objReader.ReadLine()
             Do Until line_in_file Is Nothing
+                schleife_verlassen = False
                 ' Only a line whose first character is ";" or "#" counts as a comment. An indented
                 ' comment is parsed as settings.
                 If Not line_in_file.StartsWith(";") And Not line_in_file.StartsWith("#") Then
@@ -610,14 +612,13 @@ Partial Public Class Linuxv7
                                         CheckBox32.Checked = True
                                     End If
                                     ' Each of the first three characters names one boot slot, in
-                                    ' order: "hup" gives Hard Disk, USB and PXE-LAN. The value
-                                    ' needs at least three characters for the Substring calls. A
-                                    ' letter other than h, u, p or n leaves that slot's box
-                                    ' unchanged.
+                                    ' order: "hup" gives Hard Disk, USB and PXE-LAN. A letter
+                                    ' other than h, u, p or n leaves that slot's box unchanged, and
+                                    ' so does a slot that a shorter value does not reach.
                                     If key = "bootorder" Then
-                                        value1 = value.Substring(0, 1)
-                                        value2 = value.Substring(1, 1)
-                                        value3 = value.Substring(2, 1)
+                                        value1 = Mid(value, 1, 1)
+                                        value2 = Mid(value, 2, 1)
+                                        value3 = Mid(value, 3, 1)
 
                                         Select Case value1
                                             Case "h"
@@ -3042,7 +3043,7 @@ Partial Public Class Linuxv7
                         End If
                     End If
                 End If
-                line_in_file = objReader.ReadLine()
+                If Not schleife_verlassen Then line_in_file = objReader.ReadLine()
             Loop
 
 

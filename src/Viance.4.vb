@@ -291,13 +291,13 @@ Partial Public Class Viance
                             ' Only the key's presence is tested; whatever its value, the box is
                             ' checked.
                             If keytext1 = "enablelocal" Then CheckBox15.Checked = True
-                            ' Only the first three characters are read, one per boot slot, so the
-                            ' value must be at least three characters long. For example, "puh"
-                            ' gives PXE-LAN, USB and then Hard Disk.
+                            ' Only the first three characters are read, one per boot slot. For
+                            ' example, "puh" gives PXE-LAN, USB and then Hard Disk. A shorter
+                            ' value gives "" for the slots it does not reach.
                             If keytext1 = "bootorder" Then
-                                value1 = tempstring.Substring(0, 1)
-                                value2 = tempstring.Substring(1, 1)
-                                value3 = tempstring.Substring(2, 1)
+                                value1 = Mid(tempstring, 1, 1)
+                                value2 = Mid(tempstring, 2, 1)
+                                value3 = Mid(tempstring, 3, 1)
                                 ' A letter other than h, u, p or n leaves that slot's box as it
                                 ' was.
                                 Select Case value1

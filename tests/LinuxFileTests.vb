@@ -159,7 +159,7 @@ Public Class LinuxFileTests
                                         "Connect=VNC_Viewer \", "Display=yes", "Connect=NX \", "Ping=yes"}
             Assert.Contains(expected, lines)
         Next
-        ' Each block is followed by an empty line, which the reader drops after a block.
+        ' Each block is followed by an empty line.
         Assert.Contains("StartMenu=1" & vbCrLf & vbCrLf & "Connect=RDP \", text)
         ' Nothing that was not set: no key without a value.
         Assert.DoesNotContain("= ", text)
@@ -195,7 +195,23 @@ Public Class LinuxFileTests
         Assert.True(CType(GlobalVar.globallxdmcpArray(0), GlobalVar.xdmcp).chooser)
         Assert.Equal(File.ReadAllText(ini), Display(f, f.DisplayLoadedFileToolStripMenuItem))
         Assert.Equal(File.ReadAllText(ini), File.ReadAllText(Generate(f)))
+        ' A file written by hand: each line after a block is read too.
+        File.WriteAllText(ini, HandWritten)
+        Modal.Expect(Of Clear_all)(Sub(c) c.Yes_Button.PerformClick())
+        f.NewToolStripMenuItem.PerformClick()
+        Modal.ExpectDialogOk()
+        f.OpenToolStripMenuItem.PerformClick()
+        Assert.Equal("Hard Disk", f.ComboBox153.Text)
+        Assert.Equal("fs2", f.TextBox1.Text)
+        Assert.Equal({2, 1}, {f.ListView1.Items.Count, f.ListView2.Items.Count})
     End Sub
+
+    ''' <summary>
+    ''' A boot order of one letter; blocks followed, without an empty line, by a setting and by a
+    ''' block of the same or an earlier kind.
+    ''' </summary>
+    Friend Const HandWritten As String = "Bootorder=H" & vbCrLf & "Connect=RDP \" & vbCrLf & "Description=Desk" & vbCrLf & "FileServer=fs2" & vbCrLf &
+        "Connect=ICA \" & vbCrLf & "Description=Mail" & vbCrLf & "Connect=ICA \" & vbCrLf & "Description=Backup" & vbCrLf
 
     <Fact>
     Public Sub NewClearsSettingsAndSessionsOnlyWhenConfirmed()

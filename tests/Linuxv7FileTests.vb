@@ -186,6 +186,13 @@ Public Class Linuxv7FileTests
             f.ListView4.Items.Count, f.ListView5.Items.Count, f.ListView6.Items.Count, f.ListView7.Items.Count, f.ListView8.Items.Count, f.ListView9.Items.Count})
         Assert.Equal("/usr/bin/tool", CType(globalv7customArray(0), GlobalVar.custom).command)
         Assert.Equal(first, Generate(f))
+        System.IO.File.WriteAllText(System.IO.Path.Combine(GlobalVar.settings_path, "wlx.ini"), LinuxFileTests.HandWritten)
+        Modal.Expect(Of Clear_all)(Sub(q) q.Yes_Button.PerformClick())
+        f.NewToolStripMenuItem.PerformClick()
+        Open(f)
+        Assert.Equal("Hard Disk", f.ComboBox153.Text)
+        Assert.Equal("fs2", f.TextBox1.Text)
+        Assert.Equal(New Integer() {2, 1}, New Integer() {f.ListView1.Items.Count, f.ListView2.Items.Count})
         f.Close()
     End Sub
 

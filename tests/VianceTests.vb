@@ -185,6 +185,12 @@ Public Class VianceTests
         Modal.ExpectDialogOk()
         f.OpenToolStripMenuItem.PerformClick()
         Assert.Equal(File.ReadAllText(ini), File.ReadAllText(Generate(f)))
+        ' A boot order of one letter sets the first slot, and the lines after it are read.
+        File.WriteAllText(ini, "Bootorder=H" & vbCrLf & "FileServer=fs2" & vbCrLf)
+        Modal.ExpectDialogOk()
+        f.OpenToolStripMenuItem.PerformClick()
+        Assert.Equal("Hard Disk", f.ComboBox153.Text)
+        Assert.Equal("fs2", f.TextBox1.Text)
     End Sub
 
     <Fact>
