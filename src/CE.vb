@@ -32,6 +32,7 @@ Public Class CE
 
         If readfile = True Then
             TXT_Input_Settings_reg.Text = OpenFileDialog1.FileName 'write the path of the reg file into the textbox
+            InputRegistry = Nothing ' a file loaded before is replaced, not added to
             readMeUnicode(OpenFileDialog1.FileName) ' read the contents of the reg file
             ' Net effect of these three replaces: every key under HKEY_LOCAL_MACHINE\ImageUpgrade,
             ' including Addons\X, ends up under ImageUpgradeBackup. The placeholder has no
@@ -58,8 +59,8 @@ Public Class CE
     End Sub
     ''' <summary>
     ''' Reads the file as UTF-16 (Encoding.Unicode) and appends every line that does not start with
-    ''' ";" to InputRegistry. Nothing here clears InputRegistry; only the New menu item resets it. A
-    ''' missing file leaves it unchanged.
+    ''' ";" to InputRegistry. Nothing here clears InputRegistry; loading a file and the New menu
+    ''' item reset it. A missing file leaves it unchanged.
     ''' </summary>
     Private Sub readMeUnicode(ByVal filePath As String)
 

@@ -77,6 +77,9 @@ Public Class CETests
     Public Sub GenerateWritesParamsIniAndConfigBinThenNewClears()
         Dim f As CE = Editor()
         Try
+            ' Loading the export again replaces the first load.
+            Modal.ExpectDialogOk()
+            f.CE_Load_Settings.PerformClick()
             f.TXT_Company_name.Text = "Acme Corp"
             f.TXT_Addon_Build.Value = 7
             f.CheckBox1.Checked = False
@@ -99,6 +102,7 @@ Public Class CETests
             Assert.False(Holds(bundle, "TerminalSecurity"))
             Assert.True(Holds(bundle, "[HKEY_LOCAL_MACHINE\ImageUpgrade\Temp]"))
             Assert.True(Holds(bundle, "[HKEY_LOCAL_MACHINE\ImageUpgradeBackup\Addons\X]"))
+            Assert.False(Holds(bundle, "ImageUpgradeBackupBackup"))
             Assert.True(Holds(bundle, """Home""=""intranet.example"""))
             ' setting9999.reg, the bundle's entry "name size" and its bytes, ends in the export's last line.
             Dim bundled As String = System.Text.Encoding.GetEncoding(28591).GetString(bundle)
